@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
         ' Reselecting the ticked entry does nothing.
         If Not ToolStripMenuItem3.Checked Then
             ' MinimumSize goes first because Size is clamped to the current minimum, so shrinking
@@ -21,7 +21,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem4_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem4.Click
         If Not ToolStripMenuItem4.Checked Then
             Me.MinimumSize = win
             Me.Size = win
@@ -35,7 +35,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItem5_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem5.Click
         If Not ToolStripMenuItem5.Checked Then
             ' A 500x400 base gives 640x512.
             Me.MinimumSize = New Size(CInt(win.Width * 1.28), CInt(win.Height * 1.28))

@@ -41,18 +41,18 @@ Partial Public Class Form1
     ''' Adding or removing rows, or editing any cell, triggers a full recount so the labels track
     ''' the grid.
     ''' </summary>
-    Private Sub DGV_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs)
+    Private Sub DGV_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles DGV.RowsAdded
 
         DGVCount()
     End Sub
 
-    Private Sub DGV_RowsRemoved(sender As Object, e As DataGridViewRowsRemovedEventArgs)
+    Private Sub DGV_RowsRemoved(sender As Object, e As DataGridViewRowsRemovedEventArgs) Handles DGV.RowsRemoved
 
         DGVCount()
     End Sub
 
 
-    Private Sub DGV_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub DGV_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles DGV.CellValueChanged
         DGVCount()
     End Sub
 
@@ -60,7 +60,7 @@ Partial Public Class Form1
     ''' A drag starts only when the left press lands on an item; IndexFromPoint gives -1 on empty
     ''' space.
     ''' </summary>
-    Private Sub ListBox4_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub ListBox4_MouseDown(sender As Object, e As MouseEventArgs) Handles ListBox4.MouseDown
         If e.Button = MouseButtons.Left Then
             Dim lb As ListBox = DirectCast(sender, ListBox)
             Dim idx As Integer = lb.IndexFromPoint(e.X, e.Y)
@@ -74,7 +74,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ListBox3_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub ListBox3_MouseDown(sender As Object, e As MouseEventArgs) Handles ListBox3.MouseDown
         If e.Button = MouseButtons.Left Then
             Dim lb As ListBox = DirectCast(sender, ListBox)
             Dim idx As Integer = lb.IndexFromPoint(e.X, e.Y)
@@ -89,7 +89,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Only string data is accepted, so drops in other formats are refused.
     ''' </summary>
-    Private Sub DGV_DragEnter(sender As Object, e As DragEventArgs)
+    Private Sub DGV_DragEnter(sender As Object, e As DragEventArgs) Handles DGV.DragEnter
         If e.Data.GetDataPresent(GetType(String)) Then
             e.Effect = DragDropEffects.Move
         Else
@@ -97,7 +97,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub DGV_DragDrop(sender As Object, e As DragEventArgs)
+    Private Sub DGV_DragDrop(sender As Object, e As DragEventArgs) Handles DGV.DragDrop
         If e.Data.GetDataPresent(GetType(String)) Then
             Dim lb As DataGridView = DirectCast(sender, DataGridView)
             Dim str As String = CStr(e.Data.GetData(GetType(String)))
@@ -112,63 +112,63 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub ListBox3_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub ListBox3_MouseEnter(sender As Object, e As EventArgs) Handles ListBox3.MouseEnter
 
 
         SSL1.Text = "印刷する組合せを「印刷組合せ」一覧へドラッグしてください。"
     End Sub
 
-    Private Sub ListBox4_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub ListBox4_MouseEnter(sender As Object, e As EventArgs) Handles ListBox4.MouseEnter
         SSL1.Text = "印刷する組合せを「印刷組合せ」一覧へドラッグしてください。"
 
     End Sub
 
-    Private Sub DGV_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub DGV_MouseEnter(sender As Object, e As EventArgs) Handles DGV.MouseEnter
 
         SSL1.Text = "印刷する組合せを編集して下さい。"
     End Sub
 
-    Private Sub Button12_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub Button12_MouseEnter(sender As Object, e As EventArgs) Handles Button12.MouseEnter
         SSL1.Text = "以前に保存した予想ファイルを開きます。"
     End Sub
 
-    Private Sub Button17_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub Button17_MouseEnter(sender As Object, e As EventArgs) Handles Button17.MouseEnter
         SSL1.Text = "保存予想数字を削除します。"
     End Sub
 
-    Private Sub Button18_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub Button18_MouseEnter(sender As Object, e As EventArgs) Handles Button18.MouseEnter
         SSL1.Text = "印刷組合せを開きます。"
 
     End Sub
 
-    Private Sub Button19_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub Button19_MouseEnter(sender As Object, e As EventArgs) Handles Button19.MouseEnter
         SSL1.Text = "印刷組合せ一覧を消去します。"
 
     End Sub
 
-    Private Sub Button20_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub Button20_MouseEnter(sender As Object, e As EventArgs) Handles Button20.MouseEnter
         SSL1.Text = "印刷組合せ一覧を保存します。"
 
     End Sub
 
-    Private Sub Button22_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub Button22_MouseEnter(sender As Object, e As EventArgs) Handles Button22.MouseEnter
         SSL1.Text = "用紙の印刷領域を変更します"
 
 
     End Sub
 
-    Private Sub Button21_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub Button21_MouseEnter(sender As Object, e As EventArgs) Handles Button21.MouseEnter
         SSL1.Text = "印刷を開始します。"
 
 
     End Sub
 
-    Private Sub チェックツールToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub チェックツールToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles チェックツールToolStripMenuItem.Click
         チェックツール.Show()
     End Sub
 
 
-    Private Sub 終了設定ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub 終了設定ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles 終了設定ToolStripMenuItem.Click
         Form3.Show()
     End Sub
 End Class

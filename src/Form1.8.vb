@@ -387,7 +387,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         Dim a As StringBuilder
         Dim i As Integer
         SFD1.FileName = saikou.ToString + "_結果"

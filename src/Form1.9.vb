@@ -358,11 +358,7 @@ Partial Public Class Form1
         Me.SSL1.Text = ""
     End Sub
 
-    ''' <summary>
-    ''' This has no Handles clause, so it runs only when attached with AddHandler. The same holds
-    ''' for the Panel4, Panel5, Panel6 and Button11 handlers.
-    ''' </summary>
-    Private Sub Panel2_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub Panel2_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel2.MouseMove
         Me.SSL1.Text = "予想する組合せから排除する組合せ方法を設定します。"
     End Sub
 
@@ -373,19 +369,18 @@ Partial Public Class Form1
         Me.SSL1.Text = ""
     End Sub
 
-    Private Sub Panel4_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub Panel4_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel4.MouseMove
         Me.SSL1.Text = ""
     End Sub
 
     ''' <summary>
     ''' This runs on Paint, not on mouse movement, so the text is set whenever the panel repaints.
-    ''' It has no Handles clause either.
     ''' </summary>
-    Private Sub Panel3_Paint(sender As Object, e As PaintEventArgs)
+    Private Sub Panel3_Paint(sender As Object, e As PaintEventArgs) Handles Panel3.Paint
         Me.SSL1.Text = "優先度を一遍に変更します。"
     End Sub
 
-    Private Sub Panel5_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub Panel5_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel5.MouseMove
         Me.SSL1.Text = "予想する組合せの数を決定します。"
     End Sub
 
@@ -428,7 +423,7 @@ Partial Public Class Form1
         Me.SSL1.Text = "読み込み一覧を消去します。"
     End Sub
 
-    Private Sub Button11_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub Button11_MouseMove(sender As Object, e As MouseEventArgs) Handles Button11.MouseMove
         Me.SSL1.Text = "当選した組合せの詳細を保存します。"
     End Sub
 
@@ -436,7 +431,7 @@ Partial Public Class Form1
         Me.SSL1.Text = "予想組合せの抽選結果を表示します。"
     End Sub
 
-    Private Sub Panel6_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub Panel6_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel6.MouseMove
         Me.SSL1.Text = ""
     End Sub
 
