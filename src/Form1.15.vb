@@ -31,6 +31,7 @@ Partial Public Class Form1
             MessageBox.Show("データファイルがありません。" & vbCrLf & "ツール → データダウンロードでデータを取得してください。", "データ確認")
         End If
         saveLoad()
+        PB()
         endl()
     End Sub
 

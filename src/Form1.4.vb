@@ -7,6 +7,7 @@ Partial Public Class Form1
     ''' the implicit conversion throws.
     ''' </summary>
     Private Sub zensyutuLoad()
+        ReDim zensyutu(43, 1)
         Dim X As Integer
         While X < DGV1.Rows.Count - 1
             Dim first As Integer = DGV1(0, X).Value.ToString
@@ -231,6 +232,7 @@ Partial Public Class Form1
 
         End While
         周期.Show()
+        DGV4.Rows.Clear()
         DGV4.Rows.Add()
         DGV4.Rows.Add()
         DGV4.Rows.Add()

@@ -23,7 +23,7 @@ Public Class 次出率
             If Form1.ysoukeisann = True Then
                 ComboBox1.SelectedIndex = Form1.CB1.SelectedIndex
             ElseIf Form1.ysoukeisann = False Then
-                ComboBox1.SelectedIndex = Form1.COB1.SelectedIndex
+                ComboBox1.SelectedIndex = Form1.COB2.SelectedIndex
             End If
         Else
             ComboBox1.SelectedIndex = Form1.secNo
@@ -222,9 +222,11 @@ Public Class 次出率
         Else
             Dim aa, hikaku As Integer
             aa = CInt(TextBox1.Text)
-            ' The index is shifted down by one, so case 0 here is the 05回 entry, case 1 is 10回,
-            ' and so on.
+            ' The index is shifted down by one, so case -1 is 全て, case 0 is the 05回 entry, case 1
+            ' is 10回, and so on.
             Select Case ComboBox1.SelectedIndex - 1
+                Case -1
+                    hikaku = aa
                 Case 0
                     hikaku = aa - 5
                 Case 1
@@ -354,10 +356,10 @@ Public Class 次出率
         Else
             Dim aa, hikaku As Integer
             aa = CInt(TextBox1.Text)
-            ' These cases are not shifted. Index 0 is 全て and goes straight to juni.
+            ' These cases are not shifted. Index 0 is 全て.
             Select Case ComboBox1.SelectedIndex
                 Case 0
-                    juni()
+                    hikaku = aa
                 Case 1
                     hikaku = aa - 5
                 Case 2

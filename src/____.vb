@@ -106,6 +106,7 @@ Public Class 予想計算
                 ichch()
         End Select
         saikouti()
+        osusume()
         BackgroundWorker1.RunWorkerAsync()
     End Sub
 
@@ -291,9 +292,9 @@ Public Class 予想計算
                         Exit Select
                 End Select
             End If
-            ' The next-draw and cycle factors are averaged, and the per-number offset is Tar(i +
-            ' 1). Example: 0 + (1.2 + 0.8) / 2 + 0 + 0.44 = 1.44.
-            Dim kakurituko As Double = (renzoku + (kouki + syuuki) / 2 + Tar(i + 1) + syuutyoudo)
+            ' The next-draw and cycle factors are averaged, and the per-number offset is Tar(i).
+            ' Example: 0 + (1.2 + 0.8) / 2 + 0 + 0.44 = 1.44.
+            Dim kakurituko As Double = (renzoku + (kouki + syuuki) / 2 + Tar(i) + syuutyoudo)
             Dim kakuritu10000 As Integer = kakurituko * 100
             ' sv(, 4) keeps the combined score ×100 before the number is folded in; Label2_Click
             ' writes it out.

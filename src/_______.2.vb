@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class チェックツール
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
         ' The suggested file name is one past Form1.saikou. For example, 1500 gives
         ' "1501回_最新集計データ".
@@ -87,7 +87,7 @@ Partial Public Class チェックツール
             For j = 0 To 42
                 ' Every cell must hold a value shaped like "...(NN%...". A missing "(" makes
                 ' Secsp(1) throw, and non-digits before "%" make CInt throw.
-                Dim jit = 次出率.DGV1.Item(j, Jba(i)).Value.ToString
+                Dim jit = 次出率.DGV1.Item(j, Jba(i) - 1).Value.ToString
                 Dim Secsp = jit.Split("(")
                 Dim Threesp = Secsp(1).Split("%")
                 Dim jit2 As Integer = CInt(Threesp(0))

@@ -1,8 +1,8 @@
 Partial Public Class チェックツール
     Inherits System.Windows.Forms.Form
 
-    Public suujikekka As String
-    Public junnikekka As String
+    Public suujikekka As String = GetAppPath() & "\kekka.dat"
+    Public junnikekka As String = GetAppPath() & "\junni.dat"
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         Dim idx As Integer

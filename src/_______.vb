@@ -110,23 +110,23 @@ Partial Public Class チェックツール
 
 
     End Sub
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         butt = 1
         Call open()
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs)
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         butt = 0
         Call open()
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs)
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         ListBox1.Items.Clear()
         ListBox2.Items.Clear()
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim zz, i As Integer
 
         Dim str As String
@@ -185,7 +185,7 @@ Partial Public Class チェックツール
         End If
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         ' The default name is built from Form1.saikou plus 2.
         SFD1.FileName = (Form1.saikou + 2).ToString & "_master2"
         Dim ssx2 As DialogResult = SFD1.ShowDialog()
@@ -203,7 +203,7 @@ Partial Public Class チェックツール
 
     End Sub
 
-    Private Sub Button6_Click(sender As Object, e As EventArgs)
+    Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         With SFD1
             .FileName = ((Form1.saikou + 2).ToString + "_master3")
         End With
