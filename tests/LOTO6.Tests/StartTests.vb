@@ -1,0 +1,43 @@
+Public Class StartTests
+
+    <Fact>
+    Public Sub LoadsTheDrawsLatestFirstAndFillsTheStatistics()
+        UI.Run(Sub()
+                   Dim lines() As String = UI.Draws(300)
+                   Dim f As LOTO6.Form1 = UI.Start(lines)
+                   Dim latest() As String = lines(300).Split(","c)
+                   Assert.Equal(300, f.saikou)
+                   Assert.Equal(300, f.DGV1.Rows.Count)
+                   Assert.Equal("300", f.DGV1.Rows(0).HeaderCell.Value)
+                   For j As Integer = 0 To 6
+                       Assert.Equal(latest(j + 1), f.DGV1(j, 0).Value)
+                   Next
+                   ' DGV31 counts the latest draw's numbers in 01-10 ... 41-43.
+                   Dim groups As Integer() = New Integer(4) {}
+                   For j As Integer = 1 To 6
+                       groups((CInt(latest(j)) - 1) \ 10) += 1
+                   Next
+                   Assert.Equal(groups, Enumerable.Range(0, 5).Select(Function(c) CInt(f.DGV31(c, 0).Value)).ToArray())
+                   Assert.Equal(300, f.DGV31.Rows.Count)
+                   Assert.Equal(6, f.DGV2.Rows.Count)
+                   Assert.Equal(6, f.DGV3.Rows.Count)
+                   Assert.Equal(3, f.DGV4.Rows.Count)
+                   Assert.True(f.DGV21.Rows.Count > 1)
+                   Assert.Equal(43, f.DGV22.Columns.Count)
+                   Assert.Equal(4, f.DGV32.Rows.Count)
+                   Assert.True(f.Button4.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WithoutADataFileTheWindowOpensAndAsksForTheDownload()
+        UI.Run(Sub()
+                   Dim said As StringBuilder = UI.AnswerMessage(DialogResult.OK)
+                   Dim f As LOTO6.Form1 = UI.Start()
+                   Assert.True(f.Visible)
+                   Assert.False(f.TabControl1.Enabled)
+                   Assert.False(f.Button4.Enabled)
+                   Assert.Contains("データダウンロード", said.ToString)
+               End Sub)
+    End Sub
+End Class

@@ -1,0 +1,133 @@
+Imports System.Collections.Concurrent
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the tests' window work on one thread, as the program runs on its own: the default form
+''' instances (My.Forms) belong to the thread that asks for them. Also starts Form1 on made-up
+''' draws and answers the dialogs that a click opens.
+''' </summary>
+Public Module UI
+    Private ReadOnly work As New BlockingCollection(Of Action)
+    Private worker As Thread
+
+    Public ReadOnly Folder As String = Path.GetDirectoryName(GetType(UI).Assembly.Location)
+    Public ReadOnly Data As String = Path.Combine(Folder, "data")
+
+    Public Sub Run(ByVal action As Action)
+        SyncLock work
+            If worker Is Nothing Then
+                worker = New Thread(Sub()
+                                        For Each a As Action In work.GetConsumingEnumerable()
+                                            a()
+                                        Next
+                                    End Sub)
+                worker.SetApartmentState(ApartmentState.STA)
+                worker.IsBackground = True
+                worker.Start()
+            End If
+        End SyncLock
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim done As New ManualResetEventSlim
+        work.Add(Sub()
+                     Try
+                         action()
+                     Catch ex As Exception
+                         failure = ExceptionDispatchInfo.Capture(ex)
+                     End Try
+                     done.Set()
+                 End Sub)
+        done.Wait()
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>
+    ''' count draws, oldest first, each six distinct numbers ascending and a bonus, in the file
+    ''' format of data\loto.dat.
+    ''' </summary>
+    Public Function Draws(ByVal count As Integer, Optional ByVal seed As Integer = 1) As String()
+        Dim r As New Random(seed)
+        Dim lines As New List(Of String) From {"回別,本数字1,本数字2,本数字3,本数字4,本数字5,本数字6,ボーナス数字"}
+        For n As Integer = 1 To count
+            Dim d As List(Of Integer) = Enumerable.Range(1, 43).OrderBy(Function(x) r.Next()).Take(7).ToList()
+            Dim six As List(Of Integer) = d.Take(6).OrderBy(Function(x) x).ToList()
+            six.Add(d(6))
+            lines.Add(n & "," & String.Join(",", six.Select(Function(x) x.ToString("00"))))
+        Next
+        Return lines.ToArray()
+    End Function
+
+    ''' <summary>
+    ''' Closes the running Form1 and opens a new one (its Load reads data\loto.dat) on these
+    ''' draws, with no stored settings. Nothing passed means no data file at all.
+    ''' </summary>
+    Public Function Start(Optional ByVal lines() As String = Nothing) As LOTO6.Form1
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Global.LOTO6.My.MyProject.Forms.Form1 = Nothing
+        Directory.CreateDirectory(Data)
+        For Each f As String In Directory.GetFiles(Data)
+            File.Delete(f)
+        Next
+        If lines IsNot Nothing Then File.WriteAllLines(Path.Combine(Data, "loto.dat"), lines, Encoding.GetEncoding(932))
+        Dim main As LOTO6.Form1 = Global.LOTO6.My.MyProject.Forms.Form1
+        main.Show()
+        Return main
+    End Function
+
+    ''' <summary>
+    ''' Hands the next modal dialog to answer, from a timer that runs inside the dialog's loop.
+    ''' </summary>
+    Public Sub Answer(ByVal answer As Action(Of Form))
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim f As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                               If f.Modal Then
+                                   t.Dispose()
+                                   answer(f)
+                               End If
+                           End Sub
+        t.Start()
+    End Sub
+
+    ''' <summary>
+    ''' Answers a file dialog with this file name.
+    ''' </summary>
+    Public Sub AnswerFile(ByVal name As String)
+        Answer(Sub(f)
+                   Controls(f).OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = name
+                   f.AcceptButton.PerformClick()
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Answers a message box with the button that gives this result, and keeps its text.
+    ''' </summary>
+    Public Function AnswerMessage(ByVal result As DialogResult) As StringBuilder
+        Dim said As New StringBuilder
+        Answer(Sub(f)
+                   said.Append(f.Text & ":" & f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                   Controls(f).OfType(Of Button).First(Function(b) b.Text = result.ToString).PerformClick()
+               End Sub)
+        Return said
+    End Function
+
+    Public Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control).SelectMany(Function(c) {c}.Concat(Controls(c)))
+    End Function
+
+    ''' <summary>
+    ''' Lets the window work go on until done says so, or fails after the given time.
+    ''' </summary>
+    Public Sub WaitFor(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 60)
+        Dim limit As Date = Date.Now.AddSeconds(seconds)
+        Do Until done()
+            If Date.Now > limit Then Throw New TimeoutException("waited " & seconds & " s")
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+End Module
