@@ -17,7 +17,8 @@ Partial Public Class Form1
 
         While cnt(0) < DGV.Rows.Count
 
-            Select Case DGV(6, cnt(0)).Value.ToString
+            ' Under Mono, Rows.Add(values) raises RowsAdded before the values are set.
+            Select Case CStr(DGV(6, cnt(0)).Value)
                 Case "印刷する"
                     cnt(1) += 1
                 Case "印刷済み"

@@ -17,9 +17,7 @@ Public Class 周期
 
     Private Sub 周期_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Form1.ysoukeisann = True Then
-            ComboBox1.SelectedIndex = Form1.CB1.SelectedIndex
         ElseIf Form1.ysoukeisann = False Then
-            ComboBox1.SelectedIndex = Form1.COB3.SelectedIndex
         End If
 
         Call sai()

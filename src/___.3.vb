@@ -84,6 +84,7 @@ Public Class 連続率
 
             a = a + 1
         Loop
+        rn.Close()
 
         Dim hani As Integer
         Select Case ComboBox1.SelectedIndex

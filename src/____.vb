@@ -57,6 +57,11 @@ Public Class 予想計算
     Public time As DateTime
     Public sel As String
     Public tise As Integer
+    ''' <summary>
+    ''' Form1's draw grid, taken on the UI thread: com4 runs on the worker, where Form1 would be a
+    ''' new, empty default instance.
+    ''' </summary>
+    Public kakoDGV As DataGridView = Form1.DGV1
 
     Public Shared Function GetAppPath() As String
         Return Path.GetDirectoryName(Reflection.Assembly.GetExecutingAssembly.Location)
@@ -1166,9 +1171,9 @@ Public Class 予想計算
                 Dim yobi As Integer
                 Dim jj As Integer
                 Dim kk As Integer
-                Do Until jj >= Form1.DGV1.Rows.Count
+                Do Until jj >= kakoDGV.Rows.Count
                     Do Until kk >= 7
-                        Dim o As String = Form1.DGV1(kk, jj).Value.ToString
+                        Dim o As String = kakoDGV(kk, jj).Value.ToString
                         Select Case o
                             Case honnsuu(0), honnsuu(1), honnsuu(2), honnsuu(3), honnsuu(4), honnsuu(5)
                                 If kk < 6 Then

@@ -40,4 +40,30 @@ Public Class StartTests
                    Assert.Contains("データダウンロード", said.ToString)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ClosingSavesTheSettingsAndTheNextStartRestoresThem()
+        UI.Run(Sub()
+                   Dim draws() As String = UI.Draws(300)
+                   Dim f As LOTO6.Form1 = UI.Start(draws)
+                   f.TrackBar5.Value = 3
+                   f.CheckBox7.Checked = False
+                   f.ComboBox11.SelectedIndex = 2
+                   f.ComboBox5.SelectedIndex = 1
+                   f.TextBox1.Text = "7"
+                   f.ToolStripMenuItem3.PerformClick()
+                   f.終了XToolStripMenuItem.PerformClick()
+                   Assert.False(f.Visible)
+                   Assert.Equal("3,True", File.ReadAllLines(Path.Combine(UI.Data, "save.dat"))(4))
+                   Dim g As LOTO6.Form1 = UI.Start(draws, keepSettings:=True)
+                   Assert.Equal(3, g.TrackBar5.Value)
+                   Assert.Equal(3, g.Tar(5))
+                   Assert.False(g.CheckBox7.Checked)
+                   Assert.False(g.CHBox(7))
+                   Assert.Equal(2, g.ComboBox11.SelectedIndex)
+                   Assert.Equal(1, g.Com(5))
+                   Assert.Equal("7", g.TextBox1.Text)
+                   Assert.Equal(640, g.Width)
+               End Sub)
+    End Sub
 End Class

@@ -63,14 +63,14 @@ Public Module UI
     ''' Closes the running Form1 and opens a new one (its Load reads data\loto.dat) on these
     ''' draws, with no stored settings. Nothing passed means no data file at all.
     ''' </summary>
-    Public Function Start(Optional ByVal lines() As String = Nothing) As LOTO6.Form1
+    Public Function Start(Optional ByVal lines() As String = Nothing, Optional ByVal keepSettings As Boolean = False) As LOTO6.Form1
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
         Next
         Global.LOTO6.My.MyProject.Forms.Form1 = Nothing
         Directory.CreateDirectory(Data)
         For Each f As String In Directory.GetFiles(Data)
-            File.Delete(f)
+            If Not keepSettings Then File.Delete(f)
         Next
         If lines IsNot Nothing Then File.WriteAllLines(Path.Combine(Data, "loto.dat"), lines, Encoding.GetEncoding(932))
         Dim main As LOTO6.Form1 = Global.LOTO6.My.MyProject.Forms.Form1
@@ -113,6 +113,22 @@ Public Module UI
                    Controls(f).OfType(Of Button).First(Function(b) b.Text = result.ToString).PerformClick()
                End Sub)
         Return said
+    End Function
+
+    ''' <summary>
+    ''' Starts a prediction run from Form1's own controls and waits for 予想計算 to finish.
+    ''' </summary>
+    Public Function Predict(ByVal f As LOTO6.Form1, ByVal mode As Integer, ByVal count As Integer) As LOTO6.予想計算
+        f.ComboBox11.SelectedIndex = mode
+        f.TextBox1.Text = count.ToString
+        f.Button4.PerformClick()
+        Dim p As LOTO6.予想計算 = Global.LOTO6.My.MyProject.Forms.予想計算
+        WaitFor(Function() p.Label2.Text.StartsWith("計算時間"))
+        Return p
+    End Function
+
+    Public Function Lines(ByVal box As ListBox) As String()
+        Return box.Items.Cast(Of String).ToArray()
     End Function
 
     Public Function Controls(ByVal parent As Control) As IEnumerable(Of Control)
