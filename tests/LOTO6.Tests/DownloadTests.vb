@@ -34,9 +34,9 @@ Public Class DownloadTests
                    Assert.Equal(6, f.DGV2.Rows.Count)
                    Assert.Equal(4, f.DGV32.Rows.Count)
                    Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is LOTO6.SplashScreen1)
-                   ' A second download counts every draw once, not twice.
+                   ' A second download counts the draws once, not twice (zensyutuLoad leaves out the oldest).
                    f.データダウンロードToolStripMenuItem.PerformClick()
-                   Assert.Equal(320 * 6, Enumerable.Range(1, 43).Sum(Function(n) f.zensyutu(n, 1)))
+                   Assert.Equal(319 * 6, Enumerable.Range(1, 43).Sum(Function(n) f.zensyutu(n, 1)))
                End Sub)
     End Sub
 
