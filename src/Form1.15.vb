@@ -45,7 +45,7 @@ Partial Public Class Form1
         saikou = lines.Length - 1
         For i As Integer = saikou To 1 Step -1
             Dim d() As String = lines(i).Split(","c)
-            Dim r As Integer = DGV1.Rows.Add(d(1), d(2), d(3), d(4), d(5), d(6), d(7))
+            Dim r As Integer = DGV1.Rows.Add(CInt(d(1)), CInt(d(2)), CInt(d(3)), CInt(d(4)), CInt(d(5)), CInt(d(6)), CInt(d(7)))
             DGV1.Rows(r).HeaderCell.Value = d(0)
         Next
     End Sub

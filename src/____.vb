@@ -1172,6 +1172,8 @@ Public Class 予想計算
                 Dim jj As Integer
                 Dim kk As Integer
                 Do Until jj >= kakoDGV.Rows.Count
+                    kk = 0
+                    kyousei = 0
                     Do Until kk >= 7
                         Dim o As String = kakoDGV(kk, jj).Value.ToString
                         Select Case o
@@ -1239,7 +1241,8 @@ Public Class 予想計算
     End Sub
 
     Private Sub hyouji()
-        Dim IP As Integer = 0
+        ' Max counts the combinations already listed, so the ranking continues after them.
+        Dim IP As Integer = Form1.ListBox1.Items.Count
         Do Until IP >= Max
             ' When fewer combinations passed than Max, only YNO entries exist and the rest of the
             ' count is skipped.

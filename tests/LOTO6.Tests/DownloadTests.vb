@@ -28,7 +28,7 @@ Public Class DownloadTests
                    f.データダウンロードToolStripMenuItem.PerformClick()
                    Assert.Equal(draws, File.ReadAllLines(Path.Combine(UI.Data, "loto.dat"), Encoding.GetEncoding(932)))
                    Assert.Equal(320, f.saikou)
-                   Assert.Equal(draws(320).Split(","c)(1), f.DGV1(0, 0).Value)
+                   Assert.Equal(CInt(draws(320).Split(","c)(1)), f.DGV1(0, 0).Value)
                    Assert.True(f.TabControl1.Enabled)
                    Assert.True(f.Button4.Enabled)
                    Assert.Equal(6, f.DGV2.Rows.Count)

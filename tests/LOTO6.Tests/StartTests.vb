@@ -10,7 +10,7 @@ Public Class StartTests
                    Assert.Equal(300, f.DGV1.Rows.Count)
                    Assert.Equal("300", f.DGV1.Rows(0).HeaderCell.Value)
                    For j As Integer = 0 To 6
-                       Assert.Equal(latest(j + 1), f.DGV1(j, 0).Value)
+                       Assert.Equal(CInt(latest(j + 1)), f.DGV1(j, 0).Value)
                    Next
                    ' DGV31 counts the latest draw's numbers in 01-10 ... 41-43.
                    Dim groups As Integer() = New Integer(4) {}

@@ -1,0 +1,164 @@
+Imports System.Text.RegularExpressions
+
+Public Class PredictionTests
+
+    ' Six distinct numbers, two digits each, ascending.
+    Private Shared Sub AssertCombinations(ByVal lines() As String, ByVal count As Integer)
+        Assert.Equal(count, lines.Length)
+        Assert.Equal(count, lines.Distinct().Count())
+        For Each s As String In lines
+            Assert.Matches("^\d\d(,\d\d){5}$", s)
+            Dim n() As Integer = s.Split(","c).Select(Function(x) CInt(x)).ToArray()
+            Assert.Equal(n.OrderBy(Function(x) x).Distinct(), n)
+            Assert.InRange(n(0), 1, 43)
+            Assert.InRange(n(5), 1, 43)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RunsListTheRequestedCombinationsInEachMode()
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   For Each mode As Integer In {1, 2, 4}
+                       f.Button6.PerformClick()
+                       Assert.Equal("0", f.Label87.Text)
+                       UI.Predict(f, mode, 5).Close()
+                       AssertCombinations(UI.Lines(f.ListBox1), 5)
+                       Assert.Equal(UI.Lines(f.ListBox1), UI.Lines(f.ListBox3))
+                       Assert.Equal("5", f.Label83.Text)
+                       Assert.Equal("5", f.Label87.Text)
+                   Next
+                   ' A second run adds to the list.
+                   UI.Predict(f, 1, 3).Close()
+                   AssertCombinations(UI.Lines(f.ListBox1), 8)
+                   f.Button6.PerformClick()
+                   Assert.Empty(f.ListBox1.Items)
+                   Assert.Empty(f.ListBox3.Items)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SavedPredictionsReadBackIntoTheResultCheck()
+        Dim file As String = Path.Combine(UI.Folder, "saved.txt")
+        IO.File.Delete(file)
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   Dim p As LOTO6.予想計算 = UI.Predict(f, 2, 6)
+                   p.Button2.PerformClick()
+                   Assert.Equal(UI.Lines(f.ListBox1).OrderBy(Function(x) x, StringComparer.Ordinal), UI.Lines(f.ListBox1))
+                   p.Button3.PerformClick()
+                   Assert.Equal(UI.Lines(f.ListBox1).OrderByDescending(Function(x) x, StringComparer.Ordinal), UI.Lines(f.ListBox1))
+                   p.Close()
+                   UI.AnswerFile(file)
+                   f.Button7.PerformClick()
+                   Assert.Equal("第301回予想数字(出にくい数字優先)", IO.File.ReadAllLines(file)(0))
+                   f.TabControl1.SelectedTab = f.TabPage3
+                   UI.AnswerFile(file)
+                   f.Button15.PerformClick()
+                   Assert.Equal(UI.Lines(f.ListBox1), UI.Lines(f.ListBox2))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ACompletedRunSavesWhereTheExitSettingsSay()
+        Dim folder As String = Path.Combine(UI.Folder, "auto")
+        If Directory.Exists(folder) Then Directory.Delete(folder, True)
+        Directory.CreateDirectory(folder)
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   f.終了設定ToolStripMenuItem.PerformClick()
+                   Dim s As LOTO6.Form3 = Global.LOTO6.My.MyProject.Forms.Form3
+                   s.ComboBox1.SelectedIndex = 1
+                   s.TextBox1.Text = folder
+                   s.CheckBox1.Checked = True
+                   s.ComboBox2.SelectedIndex = 1
+                   s.Button1.PerformClick()
+                   Assert.Equal({"1", folder, "1", "1"}, File.ReadAllLines(Path.Combine(UI.Data, "settei2.ini")))
+                   For run As Integer = 1 To 2
+                       Dim p As LOTO6.予想計算 = UI.Predict(f, 1, 4)
+                       Dim notice As Form = Application.OpenForms.Cast(Of Form).Single(Function(x) TypeOf x Is LOTO6.Form4)
+                       CType(notice, LOTO6.Form4).Button1.PerformClick()
+                       p.Close()
+                   Next
+                   ' Ascending, and the second run kept the first file.
+                   Dim first() As String = File.ReadAllLines(Path.Combine(folder, "301_2.txt"))
+                   Assert.Equal("第301回予想数字(出やすい数字優先)", first(0))
+                   Assert.Equal(first.Skip(1).OrderBy(Function(x) x, StringComparer.Ordinal), first.Skip(1))
+                   Assert.Equal(5, first.Length)
+                   Assert.Equal(9, File.ReadAllLines(Path.Combine(folder, "301_2_1.txt")).Length)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheCountBoxTakesDigitsOnlyWithinItsLimits()
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   f.TextBox1.Text = ""
+                   Assert.Equal("0", f.TextBox1.Text)
+                   f.TextBox1.Text = "9999999"
+                   Assert.Equal("6096454", f.TextBox1.Text)
+                   Dim letter As New KeyPressEventArgs("a"c)
+                   GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TextBox1, {letter})
+                   Assert.True(letter.Handled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ThePriorityOfANumberRaisesThatNumber()
+        Dim favoured() As Integer = {3, 10, 17, 24, 31, 38}
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   For n As Integer = 1 To 43
+                       CType(f.Controls.Find("TrackBar" & n, True)(0), TrackBar).Value = If(favoured.Contains(n), 5, -5)
+                   Next
+                   ' 出にくい数字優先 keeps the highest scores.
+                   Dim p As LOTO6.予想計算 = UI.Predict(f, 2, 1)
+                   Assert.All(favoured, Sub(n) Assert.True(p.CHBox(n), n & " not kept"))
+                   p.Close()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheFiltersReachTheRunAndARunWithNothingLeftSaysSo()
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   f.ComboBox5.SelectedIndex = 1
+                   UI.Predict(f, 1, 5).Close()
+                   Assert.All(UI.Lines(f.ListBox1), Sub(s) Assert.True(CInt(s.Substring(0, 2)) > 10, s))
+                   ' No number from any band.
+                   f.Button6.PerformClick()
+                   For n As Integer = 5 To 9
+                       CType(f.Controls.Find("ComboBox" & n, True)(0), ComboBox).SelectedIndex = 1
+                   Next
+                   Dim p As LOTO6.予想計算 = UI.Predict(f, 1, 5)
+                   Assert.Empty(f.ListBox1.Items)
+                   Assert.StartsWith("予想計算出力エラー", p.Label1.Text)
+                   Assert.Equal("OK", p.Button3.Text)
+                   p.Button3.PerformClick()
+                   Assert.False(p.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ThePastDrawFilterRemovesCombinationsThatWon()
+        ' Numbers 1 to 7 only, no other filter: every six of them hold five of the draw 01-06.
+        Dim draws As List(Of String) = UI.Draws(300).ToList()
+        draws(150) = "150,01,02,03,04,05,06,07"
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(draws.ToArray())
+                   For n As Integer = 1 To 9
+                       CType(f.Controls.Find("ComboBox" & n, True)(0), ComboBox).SelectedIndex = 0
+                   Next
+                   For n As Integer = 8 To 43
+                       CType(f.Controls.Find("CheckBox" & n, True)(0), CheckBox).Checked = False
+                   Next
+                   Dim ofSeven As Func(Of Integer) = Function() UI.Lines(f.ListBox1).Count(Function(s) s.Split(","c).All(Function(x) CInt(x) <= 7))
+                   UI.Predict(f, 0, 500).Close()
+                   Assert.Equal(7, ofSeven())
+                   f.Button6.PerformClick()
+                   f.ComboBox4.SelectedIndex = 1
+                   UI.Predict(f, 0, 500).Close()
+                   Assert.Equal(0, ofSeven())
+               End Sub)
+    End Sub
+End Class
