@@ -41,9 +41,12 @@ Public Class 連続率
             ' Cells are read as count回(pct%), and the percent is the text between "(" and "%". The
             ' grid must be filled first, which is why jun runs above.
             temp = DGV1.Item(i, 1).Value.ToString
-            Dim bbb() As String = temp.Split("(")
-            Dim ccc() As String = bbb(1).Split("%")
-            rr = rr + CDbl(ccc(0))
+            ' "－" (no such run in the range) counts as 0%, as saikako32 reads these cells.
+            If temp.Length > 1 Then
+                Dim bbb() As String = temp.Split("(")
+                Dim ccc() As String = bbb(1).Split("%")
+                rr = rr + CDbl(ccc(0))
+            End If
         Next
         ' rr is a sum of whole percents. With rr = 430, this stores 10, and rr / 4300 = 0.1 shows
         ' as 10.0%.

@@ -79,19 +79,20 @@ Public Module UI
     End Function
 
     ''' <summary>
-    ''' Hands the next modal dialog to answer, from a timer that runs inside the dialog's loop.
+    ''' Hands the next modal dialog to reply, from a timer that runs inside the dialog's loop.
     ''' </summary>
-    Public Sub Answer(ByVal answer As Action(Of Form))
+    Public Function Answer(ByVal reply As Action(Of Form)) As System.Windows.Forms.Timer
         Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
-                               Dim f As Form = Application.OpenForms(Application.OpenForms.Count - 1)
-                               If f.Modal Then
+                               Dim f As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal)
+                               If f IsNot Nothing Then
                                    t.Dispose()
-                                   answer(f)
+                                   reply(f)
                                End If
                            End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     ''' <summary>
     ''' Answers a file dialog with this file name.
@@ -129,6 +130,24 @@ Public Module UI
 
     Public Function Lines(ByVal box As ListBox) As String()
         Return box.Items.Cast(Of String).ToArray()
+    End Function
+
+    ''' <summary>
+    ''' What the dialogs that action opens say (each answered OK), or "" when it opens none.
+    ''' </summary>
+    Public Function Said(ByVal action As Action) As String
+        Dim text As New StringBuilder
+        Dim t As System.Windows.Forms.Timer = Nothing
+        Dim answer As Action(Of Form) = Sub(f)
+                                            Dim field As Reflection.FieldInfo = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                            text.Append(f.Text & ":" & If(field Is Nothing, "", field.GetValue(f)) & ";")
+                                            If f.AcceptButton IsNot Nothing Then f.AcceptButton.PerformClick() Else f.Close()
+                                            t = UI.Answer(answer)
+                                        End Sub
+        t = UI.Answer(answer)
+        action()
+        t.Dispose()
+        Return text.ToString
     End Function
 
     Public Function Controls(ByVal parent As Control) As IEnumerable(Of Control)

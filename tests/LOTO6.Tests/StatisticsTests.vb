@@ -1,0 +1,91 @@
+Public Class StatisticsTests
+
+    ' The count in a cell such as "3回 (12%)"; "－" is 0.
+    Private Shared Function Count(ByVal cell As Object) As Integer
+        Dim s As String = cell.ToString
+        Return If(s.Contains("回"), CInt(s.Split("回"c)(0)), 0)
+    End Function
+
+    <Fact>
+    Public Sub EachShowAllOpensItsFullWindowWithTheRangeOfItsGroup()
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   f.TabControl1.SelectedTab = f.TabPage1
+                   f.COB1.SelectedIndex = 3
+                   f.COB2.SelectedIndex = 2
+                   f.Button1.PerformClick()
+                   Dim r As LOTO6.連帯率 = Global.LOTO6.My.MyProject.Forms.連帯率
+                   Assert.Equal(FormWindowState.Normal, r.WindowState)
+                   Assert.Equal(3, r.ComboBox1.SelectedIndex)
+                   Assert.Equal(43, r.DGV1.Rows.Count)
+                   f.Button2.PerformClick()
+                   Dim n As LOTO6.次出率 = Global.LOTO6.My.MyProject.Forms.次出率
+                   Assert.Equal(FormWindowState.Normal, n.WindowState)
+                   Assert.Equal(2, n.ComboBox1.SelectedIndex)
+                   Assert.Equal(43, n.DGV1.Rows.Count)
+                   f.Button3.PerformClick()
+                   Dim c As LOTO6.周期 = Global.LOTO6.My.MyProject.Forms.周期
+                   Assert.Equal(FormWindowState.Normal, c.WindowState)
+                   Assert.True(c.DGV1.Rows.Count > 0)
+                   f.TabControl1.SelectedTab = f.TabPage2
+                   f.COB4.SelectedIndex = 7
+                   f.Button5.PerformClick()
+                   Dim s As LOTO6.連続率 = Global.LOTO6.My.MyProject.Forms.連続率
+                   Assert.Equal(FormWindowState.Normal, s.WindowState)
+                   Assert.Equal(7, s.ComboBox1.SelectedIndex)
+                   Assert.True(s.DGV1.Rows.Count > 0)
+                   Assert.All({r, n, c, s}, Sub(w) Assert.True(w.Visible))
+                   Assert.False(f.sec)
+                   Assert.False(f.LoadMost)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheFullNextDrawWindowRecomputesItsRangeAndRefusesOneLongerThanTheCount()
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   f.TabControl1.SelectedTab = f.TabPage1
+                   f.Button2.PerformClick()
+                   Dim n As LOTO6.次出率 = Global.LOTO6.My.MyProject.Forms.次出率
+                   ' 全て over the first 100 draws: 100 earlier draws of six numbers.
+                   n.ComboBox1.SelectedIndex = 0
+                   n.TextBox1.Text = "100"
+                   Assert.Equal("", UI.Said(Sub() n.Button1.PerformClick()))
+                   Assert.Equal(600, Enumerable.Range(0, 43).Sum(Function(r) CInt(n.DGV1.Rows(r).HeaderCell.Value.ToString.Split("("c, "回"c)(1))))
+                   Assert.Equal("", UI.Said(Sub() n.Button4.PerformClick()))
+                   Assert.EndsWith("(1位)", n.DGV1.Rows(0).HeaderCell.Value.ToString)
+                   n.ComboBox1.SelectedIndex = 1
+                   n.TextBox1.Text = "3"
+                   Assert.Contains("設定回数が不足しています", UI.Said(Sub() n.Button1.PerformClick()))
+                   ' The count box keeps to the draws there are.
+                   n.TextBox1.Text = "999"
+                   Assert.Equal("300", n.TextBox1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheUpdateButtonsRecomputeWithTheRangeOfTheirGroup()
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   f.TabControl1.SelectedTab = f.TabPage1
+                   ' 05回: no pair or follow-up can have been counted more than five times.
+                   f.COB1.SelectedIndex = 1
+                   f.BT1.PerformClick()
+                   f.COB2.SelectedIndex = 1
+                   f.BT2.PerformClick()
+                   For Each grid As DataGridView In {f.DGV2, f.DGV3}
+                       Assert.Equal(6, grid.Rows.Count)
+                       Assert.All(grid.Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)), Sub(c) Assert.InRange(Count(c.Value), 0, 5))
+                   Next
+                   Assert.Equal(1, f.saikakoCMB(2))
+                   f.COB3.SelectedIndex = 2
+                   f.BT3.PerformClick()
+                   Assert.Equal(3, f.DGV4.Rows.Count)
+                   f.TabControl1.SelectedTab = f.TabPage2
+                   f.COB4.SelectedIndex = 1
+                   f.BT4.PerformClick()
+                   Assert.Equal(1, f.saikakoCMB(4))
+                   Assert.InRange(Enumerable.Range(1, f.DGV21.Rows.Count - 1).Sum(Function(r) Count(f.DGV21(0, r).Value)), 0, 5)
+               End Sub)
+    End Sub
+End Class
