@@ -12,6 +12,7 @@ Imports System.Threading
 Public Module UI
     Private ReadOnly work As New BlockingCollection(Of Action)
     Private worker As Thread
+    Private ReadOnly pending As New List(Of System.Windows.Forms.Timer)
 
     Public ReadOnly Folder As String = Path.GetDirectoryName(GetType(UI).Assembly.Location)
     Public ReadOnly Data As String = Path.Combine(Folder, "data")
@@ -32,6 +33,11 @@ Public Module UI
         Dim failure As ExceptionDispatchInfo = Nothing
         Dim done As New ManualResetEventSlim
         work.Add(Sub()
+                     ' Answers that an earlier test left unused would answer this one's dialogs.
+                     For Each t As System.Windows.Forms.Timer In pending
+                         t.Dispose()
+                     Next
+                     pending.Clear()
                      Try
                          action()
                      Catch ex As Exception
@@ -91,6 +97,7 @@ Public Module UI
                                End If
                            End Sub
         t.Start()
+        pending.Add(t)
         Return t
     End Function
 
