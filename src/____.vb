@@ -563,9 +563,9 @@ Public Class 予想計算
                 Dim honn As Integer = honnsuu(i1)
                 Select Case honn
                     Case listmae1
-                        ' An anchor gets a placeholder with zero score and number 44, outside
-                        ' 1–43.
-                        list1(i1) = "0000000000,44"
+                        ' An anchor gets an empty placeholder, which sorts below every entry,
+                        ' zero and negative scores too, so it is never taken as the next anchor.
+                        list1(i1) = ""
                     Case Else
                         ' Signed decode: -507 / 100 = -5.07 gives -5, and |-507| - |-500| = 7, so
                         ' the number comes out positive for negative scores too.
@@ -594,7 +594,7 @@ Public Class 予想計算
                 Dim honn As Integer = honnsuu(i1)
                 Select Case honn
                     Case listmae1, yobimae
-                        list2(i1) = "0000000000,44"
+                        list2(i1) = ""
                     Case Else
                         Dim tensuu As Integer = listcopy(i1) / 100
                         Dim no2 As Integer = Math.Abs(listcopy(i1)) - Math.Abs(tensuu * 100)
@@ -618,7 +618,7 @@ Public Class 予想計算
                 Dim honn As Integer = honnsuu(i1)
                 Select Case honn
                     Case listmae1, yobimae, yobimae2
-                        list3(i1) = "0000000000,44"
+                        list3(i1) = ""
                     Case Else
                         Dim tensuu As Integer = listcopy(i1) / 100
                         Dim no2 As Integer = Math.Abs(listcopy(i1)) - Math.Abs(tensuu * 100)
@@ -641,7 +641,7 @@ Public Class 予想計算
                 Dim honn As Integer = honnsuu(i1)
                 Select Case honn
                     Case listmae1, yobimae, yobimae2, yobimae3
-                        list4(i1) = "0000000000,44"
+                        list4(i1) = ""
                     Case Else
                         Dim tensuu As Integer = listcopy(i1) / 100
                         Dim no2 As Integer = Math.Abs(listcopy(i1)) - Math.Abs(tensuu * 100)
@@ -665,7 +665,7 @@ Public Class 予想計算
                 Dim honn As Integer = honnsuu(i1)
                 Select Case honn
                     Case listmae1, yobimae, yobimae2, yobimae3, yobimae4
-                        list5(i1) = "0000000000,44"
+                        list5(i1) = ""
                     Case Else
                         Dim tensuu As Integer = listcopy(i1) / 100
                         Dim no2 As Integer = Math.Abs(listcopy(i1)) - Math.Abs(tensuu * 100)

@@ -119,6 +119,20 @@ Public Class PredictionTests
     End Sub
 
     <Fact>
+    Public Sub TheDataRangeReachesTheRun()
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   ' The first entry after 全て: the statistics of the run take the latest five draws.
+                   f.CB1.SelectedIndex = 1
+                   UI.Predict(f, 1, 5).Close()
+                   Assert.Equal(5 * 6, Enumerable.Range(1, 43).Sum(Function(n) f.rentaihyou(44, n)))
+                   Assert.Equal(1, f.CB1CH)
+                   Assert.False(f.ysoukeisann)
+                   AssertCombinations(UI.Lines(f.ListBox1), 5)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheFiltersReachTheRunAndARunWithNothingLeftSaysSo()
         UI.Run(Sub()
                    Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
