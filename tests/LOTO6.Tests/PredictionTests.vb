@@ -119,6 +119,29 @@ Public Class PredictionTests
     End Sub
 
     <Fact>
+    Public Sub ThePriorityButtonsSetTheSliders()
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   Dim level As Func(Of Integer, Integer) = Function(v) Enumerable.Range(1, 43).Count(Function(n) f.Tar(n) = v)
+                   For i As Integer = 1 To 6
+                       f.B3.PerformClick()
+                   Next
+                   f.B1.PerformClick()
+                   Assert.All(Enumerable.Range(1, 10), Sub(n) Assert.Equal(4, f.Tar(n)))
+                   Assert.Equal("＋4", f.Label1.Text)
+                   Assert.Contains("＋4： 10", f.Labe1.Text)
+                   f.B17.PerformClick()
+                   Assert.All(Enumerable.Range(1, 48), Sub(n) Assert.InRange(f.Tar(n), -5, 5))
+                   f.B16.PerformClick()
+                   Assert.Equal(43, level(0))
+                   ' お任せ ranks the numbers four to a level, +5 down to -5.
+                   f.B18.PerformClick()
+                   Assert.All(Enumerable.Range(-4, 10), Sub(v) Assert.Equal(4, level(v)))
+                   Assert.Equal(3, level(-5))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TheDataRangeReachesTheRun()
         UI.Run(Sub()
                    Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
