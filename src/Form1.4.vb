@@ -241,23 +241,23 @@ Partial Public Class Form1
         DGV4.Rows(2).HeaderCell.Value = "周期内"
 
         While Y < 6
-            ' PR never exceeds saikou - 2, so shu is at least 1 and shu - 1 is a valid row. For
-            ' example, saikou = 100 and PR = 95 give shu = 4, which reads row 3.
+            ' PR never exceeds saikou - 2, so shu is at least 1. For example, saikou = 100 and
+            ' PR = 95 give shu = 4, which reads row 3; a short range may have no such row ("－").
             Dim shu As Integer = saikou - PR(Y) - 1
 
             DGV4.Columns(Y).HeaderCell.Value = (n(Y)).ToString
             DGV4(Y, 0).Value = shu.ToString + "回"
-            DGV4(Y, 1).Value = 周期.DGV1(n(Y) - 1, shu - 1).Value.ToString
+            DGV4(Y, 1).Value = If(shu > 周期.DGV1.Rows.Count, "－", 周期.DGV1(n(Y) - 1, shu - 1).Value.ToString)
 
             Dim L As Integer = 0
             Dim i As Integer
             Dim kaisu As Integer = 0
             Dim matiwariai As Integer = 0
 
-            ' Sums 周期 rows 0 to shu - 1 for this number. Each cell is expected to look like
-            ' "3回(12%)": the count comes before 回 and the percent sits between "(" and "%". Cells
-            ' of zero or one character are skipped.
-            While L < shu
+            ' Sums 周期 rows 0 to shu - 1, those there are, for this number. Each cell is expected to
+            ' look like "3回(12%)": the count comes before 回 and the percent sits between "(" and
+            ' "%". Cells of zero or one character are skipped.
+            While L < shu And L < 周期.DGV1.Rows.Count
                 Dim str As String = 周期.DGV1(n(Y) - 1, L).Value.ToString
                 If str.Length > 1 Then
                     Dim st() As String = str.Split("回")

@@ -17,7 +17,9 @@ Public Class 周期
 
     Private Sub 周期_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Form1.ysoukeisann = True Then
+            ComboBox1.SelectedIndex = ComboBox1.FindStringExact(StrConv(Form1.CB1.Text, VbStrConv.Narrow).Replace("以内", ""))
         ElseIf Form1.ysoukeisann = False Then
+            ComboBox1.SelectedIndex = Form1.COB3.SelectedIndex
         End If
 
         Call sai()
@@ -28,9 +30,9 @@ Public Class 周期
         Form1.syuukihyou = hyou.Clone
 
         If Form1.LoadMost = True Then
+            Me.WindowState = FormWindowState.Normal
             Me.MinimumSize = New Size(480, 480)
             Me.Size = New Size(480, 480)
-            Me.WindowState = FormWindowState.Normal
         End If
         Me.TopMost = True
 
@@ -47,9 +49,8 @@ Public Class 周期
         '１付き回数テーブル作成（loto(5, 1000)）
         Dim sr As System.IO.StreamReader = New System.IO.StreamReader(lotod, System.Text.Encoding.GetEncoding(932))
         Dim max As Integer = CInt(TextBox1.Text)
-        ' loto has max+1 rows, so the data file may hold at most max+1 draw lines after its
-        ' header.
-        ReDim loto(5, max)
+        ' loto holds every draw of the file; the count box max only ends the window.
+        ReDim loto(5, saikou)
         Do Until sr.Peek() <= -1
             Dim readstr As String = sr.ReadLine()
 
@@ -147,6 +148,8 @@ Public Class 周期
                     End If
                 End If
             End If
+            ' A number's first draw is measured from the window's start, max - zz, as keisan does.
+            If ok(xz) = 0 And saidai < ndx - (max - zz) Then saidai = ndx - (max - zz)
 
             ok(xz) += 1
             o2(xz) += 1
@@ -227,8 +230,8 @@ Public Class 周期
                             Case 10 : hou = 300
                         End Select
                         ' In a limited window the first occurrence is measured from the window
-                        ' start, saikou - hou.
-                        ti = ss(yy, zzz) - (saikou - hou)
+                        ' start, the count box's draw less hou.
+                        ti = ss(yy, zzz) - (CInt(TextBox1.Text) - hou)
                     Else
                         ti = ss(yy, zzz) - ss(yy, zzz - 1)
                     End If

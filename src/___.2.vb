@@ -20,7 +20,7 @@ Public Class 連帯率
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If (Form1.sec = False) Then
             If (Form1.ysoukeisann = True) Then
-                ComboBox1.SelectedIndex = Form1.CB1.SelectedIndex
+                ComboBox1.SelectedIndex = ComboBox1.FindStringExact(StrConv(Form1.CB1.Text, VbStrConv.Narrow).Replace("以内", ""))
             Else
                 If (Form1.ysoukeisann = False) Then
                     ComboBox1.SelectedIndex = Form1.COB1.SelectedIndex
@@ -37,9 +37,9 @@ Public Class 連帯率
 
         ' The window starts minimized, so it opens at normal size only when LoadMost is set.
         If (Form1.LoadMost = True) Then
+            Me.WindowState = FormWindowState.Normal
             Me.MinimumSize = New System.Drawing.Size(480, 480)
             Me.Size = New System.Drawing.Size(480, 480)
-            Me.WindowState = FormWindowState.Normal
         End If
 
         Me.TopMost = True
@@ -217,8 +217,9 @@ Public Class 連帯率
                     kaisu2 = CInt(ComboBox1.Text.Substring(0, ComboBox1.Text.Length - 1) - 1)
             End Select
 
-            ' kaisu2 must reach 1, so with "全て" TextBox1 must be at least 2.
-            If (kaisu2 <= 0) Then
+            ' kaisu2 must reach 1, so with "全て" TextBox1 must be at least 2, and a range may not
+            ' be longer than TextBox1's count.
+            If (kaisu2 <= 0 Or kaisu2 >= kaisu1) Then
                 MessageBox.Show("設定回数が不足しています。")
                 Exit Sub
             Else

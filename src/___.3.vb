@@ -18,9 +18,8 @@ Public Class 連続率
     End Function
     Private Sub 連続率_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Form1.ysoukeisann = True Then
-            ' The index is copied across, so both combo boxes must list their ranges in the same
-            ' order as this one.
-            ComboBox1.SelectedIndex = Form1.CB1.SelectedIndex
+            ' CB1's range is taken by name: "１０回以内" is "10回" here.
+            ComboBox1.SelectedIndex = ComboBox1.FindStringExact(StrConv(Form1.CB1.Text, VbStrConv.Narrow).Replace("以内", ""))
         ElseIf Form1.ysoukeisann = False Then
             ComboBox1.SelectedIndex = Form1.COB4.SelectedIndex
         End If
@@ -29,9 +28,9 @@ Public Class 連続率
         ' Form1 keeps its own copy of the table as it stands after this calculation.
         Form1.renzokuhyou = CType(hyou.Clone, Integer(,))
         If Form1.LoadMost = True Then
+            WindowState = FormWindowState.Normal
             Me.MinimumSize = New System.Drawing.Size(480, 480)
             Me.Size = New System.Drawing.Size(480, 480)
-            WindowState = FormWindowState.Normal
         End If
         Me.TopMost = True
         '平均連続率
@@ -52,7 +51,7 @@ Public Class 連続率
         ' as 10.0%.
         Form1.osme2(3, 0) = CInt(rr / 43)
         Dim ii As Double = CDbl(rr / 4300)
-        Form1.Label98.Text = Form1.Label98.Text & "　平均連続率" & ii.ToString("0.0%")
+        Form1.Label98.Text = Form1.Label98.Text.Split("　"c)(0) & "　平均連続率" & ii.ToString("0.0%")
     End Sub
     Private Sub sai()
         saikou = Form1.saikou
@@ -223,9 +222,10 @@ Public Class 連続率
                 y = y + 1
                 Dim aa As Integer
                 ' A difference of 1 means the number also came up in the previous draw, so the run
-                ' length z grows. Any other gap resets z to 0, the non-consecutive row.
+                ' length z grows. Any other gap, and a number's first sighting, reset z to 0, the
+                ' non-consecutive row.
                 aa = CInt(ss(x, y) - ss(x, y - 1))
-                If aa = 1 Then
+                If aa = 1 And y > 1 Then
                     z = z + 1
                     hyou(x, z) = hyou(x, z) + 1
                 Else

@@ -21,7 +21,7 @@ Public Class 次出率
     Private Sub 次出率_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Form1.sec = False Then
             If Form1.ysoukeisann = True Then
-                ComboBox1.SelectedIndex = Form1.CB1.SelectedIndex
+                ComboBox1.SelectedIndex = ComboBox1.FindStringExact(StrConv(Form1.CB1.Text, VbStrConv.Narrow).Replace("以内", ""))
             ElseIf Form1.ysoukeisann = False Then
                 ComboBox1.SelectedIndex = Form1.COB2.SelectedIndex
             End If
@@ -36,9 +36,9 @@ Public Class 次出率
         If Form1.LoadMost = True Then
             ' The designer opens this window minimized. It is restored at a fixed size only when
             ' Form1.LoadMost is set.
+            Me.WindowState = FormWindowState.Normal
             Me.MinimumSize = New Size(480, 480)
             Me.Size = New Size(480, 480)
-            Me.WindowState = FormWindowState.Normal
         End If
         ' Staying on top keeps this window above Form1 until it closes, and then FormClosed sets
         ' Form1 back on top.
@@ -85,7 +85,7 @@ Public Class 次出率
         aite = CInt(TextBox1.Text)
         Select Case ComboBox1.SelectedIndex
             Case 0
-                hani = aite
+                hani = aite - 1
             Case 1
                 hani = 5
             Case 2
@@ -108,8 +108,8 @@ Public Class 次出率
                 hani = 300
         End Select
         ' Example: aite=100 with 10回 gives hikaku=90. The loop then counts the pairs (89→90)
-        ' through (98→99). With 全て, hani equals aite, so the pairs run from (0→1) to
-        ' (aite-1→aite).
+        ' through (98→99). With 全て, hani is aite - 1, so the pairs run from (0→1) to
+        ' (aite-2→aite-1), the last draw of the count.
         hikaku = aite - hani
         For i = 0 To hani - 1
             ' The first pair needs hikaku-1 to be 0 or more. After that hikaku only grows, so this

@@ -263,9 +263,9 @@ Public Class 予想計算
                                 jisyutugoukei = 0
                             Case Else
                                 ' Sums the first zensyutu(i, 0) entries of this number's row in
-                                ' syuukihyou. Numbers from the latest draw contribute 0, leaving
-                                ' only Tar(46) / 10.
-                                Do Until y >= zensyutu(i, 0)
+                                ' syuukihyou, those that a short range has. Numbers from the
+                                ' latest draw contribute 0, leaving only Tar(46) / 10.
+                                Do Until y >= zensyutu(i, 0) Or y > UBound(syuukihyou, 2)
                                     Dim jisyutu21 As Integer = syuukihyou(i, y)
                                     jisyutugoukei = jisyutugoukei + jisyutu21
                                     y = y + 1
@@ -783,10 +783,9 @@ Public Class 予想計算
                     hon = hon + 1
                 End If
             End If
-            ' Stops at the first selectable number, or once hon exceeds 36 + iChNo (36 for the
-            ' first position, 41 for the sixth). hon is stored in both cases, and the callers
-            ' compare it with the DM limits.
-            If hon > 43 - (7 - iChNo) Then
+            ' Stops at the first selectable number, or past 43 with no selectable number left:
+            ' hon (44) is stored then, and the callers' DM limits end that level's loop.
+            If hon > 43 Then
                 tyu = True
                 honnsuu(iChNo) = hon
             End If
@@ -1071,23 +1070,23 @@ Public Class 予想計算
             Array.Sort(hon)
             Array.Reverse(hon)
             honkazu = hon(0)
-            ' honkazu is the largest count of numbers sharing one digit. A setting of k rejects
-            ' the combination once that count exceeds k - 1.
+            ' honkazu is the largest count of numbers sharing one digit. A setting of k (k + 1 以上削除)
+            ' rejects the combination once that count exceeds k.
             Select Case Com(2)
                 Case 1
-                    If honkazu > 0 Then
-                        ok = False
-                    End If
-                Case 2
                     If honkazu > 1 Then
                         ok = False
                     End If
-                Case 3
+                Case 2
                     If honkazu > 2 Then
                         ok = False
                     End If
-                Case 4
+                Case 3
                     If honkazu > 3 Then
+                        ok = False
+                    End If
+                Case 4
+                    If honkazu > 4 Then
                         ok = False
                     End If
             End Select
@@ -1141,19 +1140,19 @@ Public Class 予想計算
             honkazu = hon(0)
             Select Case Com(3)
                 Case 1
-                    If honkazu > 0 Then
-                        ok = False
-                    End If
-                Case 2
                     If honkazu > 1 Then
                         ok = False
                     End If
-                Case 3
+                Case 2
                     If honkazu > 2 Then
                         ok = False
                     End If
-                Case 4
+                Case 3
                     If honkazu > 3 Then
+                        ok = False
+                    End If
+                Case 4
+                    If honkazu > 4 Then
                         ok = False
                     End If
             End Select

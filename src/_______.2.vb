@@ -85,9 +85,9 @@ Partial Public Class チェックツール
 
         For i = 0 To 5
             For j = 0 To 42
-                ' Every cell must hold a value shaped like "...(NN%...". A missing "(" makes
-                ' Secsp(1) throw, and non-digits before "%" make CInt throw.
-                Dim jit = 次出率.DGV1.Item(j, Jba(i) - 1).Value.ToString
+                ' Each cell holds a value shaped like "...(NN%...", or "－" for a pair at 0%,
+                ' read as "(0%)" as saikako32 reads these cells.
+                Dim jit = 次出率.DGV1.Item(j, Jba(i) - 1).Value.ToString.Replace("－", "(0%)")
                 Dim Secsp = jit.Split("(")
                 Dim Threesp = Secsp(1).Split("%")
                 Dim jit2 As Integer = CInt(Threesp(0))
@@ -175,8 +175,8 @@ Partial Public Class チェックツール
             For i = 0 To 5
                 For j = 0 To 42
                     ' In this export, number n is looked up at row n-1. Each cell's text between
-                    ' "(" and ")" is kept.
-                    Dim jit = 次出率.DGV1.Item(j, Jba2(i) - 1).Value.ToString
+                    ' "(" and ")" is kept; "－" is a pair at 0% and is written "0%".
+                    Dim jit = 次出率.DGV1.Item(j, Jba2(i) - 1).Value.ToString.Replace("－", "(0%)")
                     Dim Secsp = jit.Split("(")
                     Dim Threesp = Secsp(1).Split(")")
                     If j = 0 Then

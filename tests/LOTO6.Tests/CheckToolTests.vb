@@ -60,9 +60,9 @@ Public Class CheckToolTests
 
     <Fact>
     Public Sub TheNextRateRankingAndTheExportsReadTheLatestDraw()
-        ' Enough draws that every follow-up rate is counted; the latest draw holds 43.
-        Dim draws As List(Of String) = UI.Draws(1500, seed:=3).ToList()
-        draws(1500) = "1500,05,11,19,27,36,43,02"
+        ' Few draws, so that 次出率 shows "－" (0%) in the latest draw's rows; that draw holds 43.
+        Dim draws As List(Of String) = UI.Draws(100, seed:=3).ToList()
+        draws(100) = "100,05,11,19,27,36,43,02"
         Dim rates As String = Path.Combine(UI.Folder, "rates.txt")
         Dim latest As String = Path.Combine(UI.Folder, "latest.txt")
         File.Delete(rates)
@@ -71,19 +71,22 @@ Public Class CheckToolTests
                    Dim f As LOTO6.Form1 = UI.Start(draws.ToArray())
                    Dim c As LOTO6.チェックツール = Open(f)
                    c.Button9.PerformClick()
-                   Dim high() As String = c.TextBox1.Text.Split(","c)
-                   Dim low() As String = c.TextBox5.Text.Split(","c)
-                   Assert.Equal(10, high.Distinct().Count())
-                   Assert.Equal(10, low.Distinct().Count())
-                   Assert.Empty(high.Intersect(low))
+                   Dim n As LOTO6.次出率 = Global.LOTO6.My.MyProject.Forms.次出率
+                   Dim cells As Func(Of Integer, IEnumerable(Of String)) = Function(x) {5, 11, 19, 27, 36, 43}.Select(Function(d) n.DGV1(x, d - 1).Value.ToString)
+                   Assert.Contains("－", Enumerable.Range(0, 43).SelectMany(cells))
+                   ' Summed rates, highest first; equal sums put the higher number first.
+                   Dim ranked() As String = Enumerable.Range(0, 43).OrderByDescending(Function(x) cells(x).Sum(Function(v) If(v = "－", 0, CInt(v.Split("("c, "%"c)(1))))).ThenByDescending(Function(x) x).Select(Function(x) (x + 1).ToString("00")).ToArray()
+                   Assert.Equal(String.Join(",", ranked.Take(10)), c.TextBox1.Text)
+                   Assert.Equal(String.Join(",", ranked.Reverse().Take(10)), c.TextBox5.Text)
                    UI.AnswerFile(rates)
                    c.Button11.PerformClick()
                    Dim lines() As String = File.ReadAllLines(rates)
                    Assert.Equal(6, lines.Length)
                    Assert.All(lines, Sub(l) Assert.Equal(43, l.Split(","c).Length))
+                   Assert.All(lines.SelectMany(Function(l) l.Split(","c)), Sub(v) Assert.Matches("^\d+%$", v))
                    UI.AnswerFile(latest)
                    c.Button8.PerformClick()
-                   Assert.Equal("1500回,5,11,19,27,36,43,2", File.ReadAllLines(latest)(0))
+                   Assert.Equal("100回,5,11,19,27,36,43,2", File.ReadAllLines(latest)(0))
                End Sub)
     End Sub
 

@@ -22,7 +22,10 @@ Public Class PredictionTests
                    For Each mode As Integer In {1, 2, 4}
                        f.Button6.PerformClick()
                        Assert.Equal("0", f.Label87.Text)
-                       UI.Predict(f, mode, 5).Close()
+                       Dim p As LOTO6.予想計算 = UI.Predict(f, mode, 5)
+                       ' Only the numbers that the run kept are placed (ランダム draws in Form1).
+                       If mode < 4 Then Assert.All(UI.Lines(f.ListBox1).SelectMany(Function(s) s.Split(","c)), Sub(n) Assert.True(p.CHBox(CInt(n)), n))
+                       p.Close()
                        AssertCombinations(UI.Lines(f.ListBox1), 5)
                        Assert.Equal(UI.Lines(f.ListBox1), UI.Lines(f.ListBox3))
                        Assert.Equal("5", f.Label83.Text)
@@ -145,10 +148,10 @@ Public Class PredictionTests
     Public Sub TheDataRangeReachesTheRun()
         UI.Run(Sub()
                    Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
-                   ' The first entry after 全て: the statistics of the run take the latest five draws.
+                   ' １０回以内: the statistics of the run take the latest ten draws.
                    f.CB1.SelectedIndex = 1
                    UI.Predict(f, 1, 5).Close()
-                   Assert.Equal(5 * 6, Enumerable.Range(1, 43).Sum(Function(n) f.rentaihyou(44, n)))
+                   Assert.Equal(10 * 6, Enumerable.Range(1, 43).Sum(Function(n) f.rentaihyou(44, n)))
                    Assert.Equal(1, f.CB1CH)
                    Assert.False(f.ysoukeisann)
                    AssertCombinations(UI.Lines(f.ListBox1), 5)
@@ -177,6 +180,32 @@ Public Class PredictionTests
     End Sub
 
     <Fact>
+    Public Sub EachDigitFilterDropsACombinationFromTheCountItNames()
+        UI.Run(Sub()
+                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   ' Three numbers share a last digit (01, 11, 21) or a tens digit (11, 12, 13).
+                   For Each c In {New With {.Box = f.ComboBox2, .Shared = {1, 11, 21}}, New With {.Box = f.ComboBox3, .Shared = {11, 12, 13}}}
+                       For n As Integer = 1 To 9
+                           CType(f.Controls.Find("ComboBox" & n, True)(0), ComboBox).SelectedIndex = 0
+                       Next
+                       For n As Integer = 1 To 43
+                           CType(f.Controls.Find("CheckBox" & n, True)(0), CheckBox).Checked = c.Shared.Contains(n) OrElse (n >= 5 And n <= 8)
+                       Next
+                       Dim three As Func(Of Integer) = Function() UI.Lines(f.ListBox1).Count(Function(s) c.Shared.All(Function(x) s.Contains(x.ToString("00"))))
+                       f.Button6.PerformClick()
+                       c.Box.SelectedIndex = 3
+                       UI.Predict(f, 0, 500).Close()
+                       Assert.Equal(4, three())
+                       f.Button6.PerformClick()
+                       c.Box.SelectedIndex = 2
+                       UI.Predict(f, 0, 500).Close()
+                       Assert.Equal(0, three())
+                       Assert.Equal(3, f.ListBox1.Items.Count)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ThePastDrawFilterRemovesCombinationsThatWon()
         ' Numbers 1 to 7 only, no other filter: every six of them hold five of the draw 01-06.
         Dim draws As List(Of String) = UI.Draws(300).ToList()
@@ -191,6 +220,8 @@ Public Class PredictionTests
                    Next
                    Dim ofSeven As Func(Of Integer) = Function() UI.Lines(f.ListBox1).Count(Function(s) s.Split(","c).All(Function(x) CInt(x) <= 7))
                    UI.Predict(f, 0, 500).Close()
+                   ' Only the ticked numbers: the seven combinations of six of them.
+                   Assert.Equal(7, f.ListBox1.Items.Count)
                    Assert.Equal(7, ofSeven())
                    f.Button6.PerformClick()
                    f.ComboBox4.SelectedIndex = 1
