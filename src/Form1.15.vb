@@ -157,6 +157,13 @@ Partial Public Class Form1
 #End Region
 
 #Region "予想計算"
+    ''' <summary>
+    ''' CB1's range as the statistics windows name it: "１０回以内" is "10回", and 全て stays 全て.
+    ''' </summary>
+    Public Function CB1Hani() As String
+        Return StrConv(CB1.Text, VbStrConv.Narrow).Replace("以内", "")
+    End Function
+
     Private Sub Button4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button4.Click
         title = ComboBox11.SelectedIndex
         If title = 4 Then

@@ -17,7 +17,7 @@ Public Class 周期
 
     Private Sub 周期_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Form1.ysoukeisann = True Then
-            ComboBox1.SelectedIndex = ComboBox1.FindStringExact(StrConv(Form1.CB1.Text, VbStrConv.Narrow).Replace("以内", ""))
+            ComboBox1.SelectedIndex = ComboBox1.FindStringExact(Form1.CB1Hani())
         ElseIf Form1.ysoukeisann = False Then
             ComboBox1.SelectedIndex = Form1.COB3.SelectedIndex
         End If

@@ -20,7 +20,7 @@ Public Class 連帯率
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If (Form1.sec = False) Then
             If (Form1.ysoukeisann = True) Then
-                ComboBox1.SelectedIndex = ComboBox1.FindStringExact(StrConv(Form1.CB1.Text, VbStrConv.Narrow).Replace("以内", ""))
+                ComboBox1.SelectedIndex = ComboBox1.FindStringExact(Form1.CB1Hani())
             Else
                 If (Form1.ysoukeisann = False) Then
                     ComboBox1.SelectedIndex = Form1.COB1.SelectedIndex

@@ -18,8 +18,8 @@ Public Class 連続率
     End Function
     Private Sub 連続率_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Form1.ysoukeisann = True Then
-            ' CB1's range is taken by name: "１０回以内" is "10回" here.
-            ComboBox1.SelectedIndex = ComboBox1.FindStringExact(StrConv(Form1.CB1.Text, VbStrConv.Narrow).Replace("以内", ""))
+            ' CB1's range is taken by name (Form1.CB1Hani).
+            ComboBox1.SelectedIndex = ComboBox1.FindStringExact(Form1.CB1Hani())
         ElseIf Form1.ysoukeisann = False Then
             ComboBox1.SelectedIndex = Form1.COB4.SelectedIndex
         End If
