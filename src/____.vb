@@ -1096,18 +1096,18 @@ Public Class 予想計算
     Private Sub com3()
         If Com(3) > 0 Then
             Dim kyousei(5) As Integer
-            kyousei(0) = honnsuu(0)
-            kyousei(1) = honnsuu(1)
-            kyousei(2) = honnsuu(2)
-            kyousei(3) = honnsuu(3)
-            kyousei(4) = honnsuu(4)
-            kyousei(5) = honnsuu(5)
+            kyousei(0) = honnsuu(0) \ 10
+            kyousei(1) = honnsuu(1) \ 10
+            kyousei(2) = honnsuu(2) \ 10
+            kyousei(3) = honnsuu(3) \ 10
+            kyousei(4) = honnsuu(4) \ 10
+            kyousei(5) = honnsuu(5) \ 10
             Dim kyousei1() As Integer = kyousei
             Dim honkazu As Integer
             Dim hon() As Integer = New Integer(9) {}
 
-            ' Numbers 10–43 are replaced by their tens digit, 1 to 4. Numbers 1–9 stay as they are
-            ' and are counted under their own value.
+            ' Each number is replaced by its tens digit: 1–9 by 0, 10–43 by 1 to 4. Unfilled
+            ' positions also give 0 and are taken off hon(0) below.
             If honnsuu(0) > 9 Then
                 kyousei1(0) = honnsuu(0).ToString.Substring(0, 1)
             End If

@@ -183,8 +183,10 @@ Public Class PredictionTests
     Public Sub EachDigitFilterDropsACombinationFromTheCountItNames()
         UI.Run(Sub()
                    Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
-                   ' Three numbers share a last digit (01, 11, 21) or a tens digit (11, 12, 13).
-                   For Each c In {New With {.Box = f.ComboBox2, .Shared = {1, 11, 21}}, New With {.Box = f.ComboBox3, .Shared = {11, 12, 13}}}
+                   ' Three numbers share a last digit (01, 11, 21) or a tens digit (11, 12, 13). The ticked
+                   ' 05-08 share no last digit, but make a group of four in the tens 0.
+                   For Each c In {New With {.Box = f.ComboBox2, .Shared = {1, 11, 21}, .Four = 7, .Three = 3},
+                                  New With {.Box = f.ComboBox3, .Shared = {11, 12, 13}, .Four = 4, .Three = 0}}
                        For n As Integer = 1 To 9
                            CType(f.Controls.Find("ComboBox" & n, True)(0), ComboBox).SelectedIndex = 0
                        Next
@@ -196,11 +198,12 @@ Public Class PredictionTests
                        c.Box.SelectedIndex = 3
                        UI.Predict(f, 0, 500).Close()
                        Assert.Equal(4, three())
+                       Assert.Equal(c.Four, f.ListBox1.Items.Count)
                        f.Button6.PerformClick()
                        c.Box.SelectedIndex = 2
                        UI.Predict(f, 0, 500).Close()
                        Assert.Equal(0, three())
-                       Assert.Equal(3, f.ListBox1.Items.Count)
+                       Assert.Equal(c.Three, f.ListBox1.Items.Count)
                    Next
                End Sub)
     End Sub
