@@ -1096,6 +1096,8 @@ Public Class 予想計算
     Private Sub com3()
         If Com(3) > 0 Then
             Dim kyousei(5) As Integer
+            ' Each number is replaced by its tens digit: 1–9 by 0, 10–43 by 1 to 4. Unfilled
+            ' positions also give 0 and are taken off hon(0) below.
             kyousei(0) = honnsuu(0) \ 10
             kyousei(1) = honnsuu(1) \ 10
             kyousei(2) = honnsuu(2) \ 10
@@ -1105,27 +1107,6 @@ Public Class 予想計算
             Dim kyousei1() As Integer = kyousei
             Dim honkazu As Integer
             Dim hon() As Integer = New Integer(9) {}
-
-            ' Each number is replaced by its tens digit: 1–9 by 0, 10–43 by 1 to 4. Unfilled
-            ' positions also give 0 and are taken off hon(0) below.
-            If honnsuu(0) > 9 Then
-                kyousei1(0) = honnsuu(0).ToString.Substring(0, 1)
-            End If
-            If honnsuu(1) > 9 Then
-                kyousei1(1) = honnsuu(1).ToString.Substring(0, 1)
-            End If
-            If honnsuu(2) > 9 Then
-                kyousei1(2) = honnsuu(2).ToString.Substring(0, 1)
-            End If
-            If honnsuu(3) > 9 Then
-                kyousei1(3) = honnsuu(3).ToString.Substring(0, 1)
-            End If
-            If honnsuu(4) > 9 Then
-                kyousei1(4) = honnsuu(4).ToString.Substring(0, 1)
-            End If
-            If honnsuu(5) > 9 Then
-                kyousei1(5) = honnsuu(5).ToString.Substring(0, 1)
-            End If
 
             hon(kyousei1(0)) = hon(kyousei1(0)) + 1
             hon(kyousei1(1)) = hon(kyousei1(1)) + 1
