@@ -18,21 +18,19 @@ Partial Public Class Form1
         ' fx and fy are always set to the same value, so horizontal and vertical positions scale
         ' together and the layout keeps its proportions.
         Dim fx, fy As Double
-        ' Me.Width is the outer width of the window, border included, not the client area. Each
-        ' Case matches one exact value, so a width of 641 or 799 does not count as 640 or 800.
+        ' Me.Width is the outer width of the window, border included, not the client area. The
+        ' largest layout that fits the width is taken.
         Select Case Me.Width
-            ' At a width of exactly 640, positions shrink to 79 percent. For example, a base point
+            ' Below 800 (the 640 window), positions shrink to 79 percent. For example, a base point
             ' of (100, 200) becomes (79, 158).
-            Case 640
+            Case Is < 800
                 fx = 0.79 : fy = 0.79
-            ' At a width of exactly 800, the factor is 1, so every control goes back to its stored
+            ' From 800 to below 1024, the factor is 1, so every control goes back to its stored
             ' base point unchanged. The base points are therefore the layout for an 800-wide
             ' window.
-            Case 800
+            Case Is < 1024
                 fx = 1 : fy = 1
-            ' Every other width takes 1.28, including widths below 640, between 640 and 800, and
-            ' anything above 800. A base point of (100, 200) becomes (128, 256) here, whatever the
-            ' actual width is.
+            ' 1024 and wider take 1.28. A base point of (100, 200) becomes (128, 256) here.
             Case Else
                 fx = 1.28 : fy = 1.28
 

@@ -13,20 +13,18 @@ Partial Public Class Form1
 
     Dim W As Double
     Dim H As Double
-    ' The width must match exactly. Only a width of exactly 640 shrinks and only exactly 800 keeps
-    ' the stored sizes. Every other width takes the Case Else branch and enlarges, including a
-    ' width below 640 and any width between 640 and 800.
+    ' The largest layout that fits the width: below 800 shrinks, below 1024 keeps the stored
+    ' sizes, and 1024 or wider enlarges.
     Select Case Me.Width
-        Case 640
+        Case Is < 800
             ' W and H are always set to the same value in every branch, so each control keeps its
             ' stored proportions apart from rounding.
             W = 0.79
             H = 0.79
 
-        Case 800
+        Case Is < 1024
             W = 1
             H = 1
-        ' This branch catches every width not matched above, not just wider ones.
         Case Else
             W = 1.28
             H = 1.28
@@ -34,7 +32,7 @@ Partial Public Class Form1
     End Select
     ' The Double product is narrowed to Integer when passed to New Size and rounded to the nearest
     ' whole pixel. For a stored width of 75, that gives 59 at 640 (59.25), 75 at 800 and 96
-    ' otherwise. Each control is paired with a fixed index in sp, so sp must already be filled in
+    ' at 1024. Each control is paired with a fixed index in sp, so sp must already be filled in
     ' this same order before this runs. The index numbers are not a plain running count of these
     ' lines; B1 reads 0 but Button11 reads 24. Keep each pairing by its index when adding,
     ' removing or reordering lines.

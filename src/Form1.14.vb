@@ -102,13 +102,13 @@ Partial Public Class Form1
         If e.Data.GetDataPresent(GetType(String)) Then
             Dim lb As DataGridView = DirectCast(sender, DataGridView)
             Dim str As String = CStr(e.Data.GetData(GetType(String)))
-            ' The text must hold at least six comma-separated fields, one per number column. Any
-            ' fields after the sixth are ignored.
+            ' The text must hold at least six comma-separated fields, one per number column; other
+            ' text is not taken. Any fields after the sixth are ignored.
             Dim buff() As String = str.Split(","c)
 
             ' Each dropped combination starts in the "to print" status, so a drop raises that
             ' count by one.
-            DGV.Rows.Add(buff(0), buff(1), buff(2), buff(3), buff(4), buff(5), "印刷する")
+            If buff.Length >= 6 Then DGV.Rows.Add(buff(0), buff(1), buff(2), buff(3), buff(4), buff(5), "印刷する")
 
         End If
     End Sub

@@ -101,9 +101,9 @@ Partial Public Class Form1
             ComboBox11.SelectedIndex = s(10)
             TextBox1.Text = s(11)
             Select Case s(12)
-                Case 640
+                Case Is < 800
                     ToolStripMenuItem3_Click(Nothing, Nothing)
-                Case 800
+                Case Is < 1024
                 Case Else
                     ToolStripMenuItem5_Click(Nothing, Nothing)
             End Select
@@ -116,9 +116,9 @@ Partial Public Class Form1
     Private Sub fontch()
         Dim f As Single
         Select Case Me.Width
-            Case 640
+            Case Is < 800
                 f = 0.79
-            Case 800
+            Case Is < 1024
                 f = 1
             Case Else
                 f = 1.28

@@ -172,6 +172,8 @@ Partial Public Class Form1
 
         Dim osusumesuu As Integer = TextBox1.Text
         For I = 1 To 43
+            ' Each number starts from zero factors; an unticked number keeps them.
+            Kosuu = 0 : bunbo = 0 : Shutu = 0 : Kako = 0
             If CHBox(I) = True Then
 
                 Select Case I
@@ -305,9 +307,10 @@ Partial Public Class Form1
             ' gives 0.5, which rounds to 0.
             Dim KAKU As Integer = KakuVU(0).ToString / 50
             Dim Goukei As Integer = ((Kosuu + (bunbo + Shutu) + Kako + KAKU) * 100)
-            ' Same packing as SaikaArray: a score of 523 for number 7 gives 52307, so sorting
-            ' osusume keeps each number attached to its score.
-            osusume(I - 1) = (Goukei * 100) + I
+            ' A score of 523 for number 7 gives 52307, so sorting osusume keeps each number
+            ' attached to its score. A negative score takes the number off, -523 giving -52307, as
+            ' B18 reads it back.
+            osusume(I - 1) = If(Goukei < 0, (Goukei * 100) - I, (Goukei * 100) + I)
         Next
 
     End Sub
@@ -517,12 +520,13 @@ Partial Public Class Form1
 
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
 
-        ' Clearing the box puts "0" back, so the Integer conversions of TextBox1.Text always have
-        ' text to read. Setting Text raises this handler again, which then takes the Else branch.
-        If TextBox1.TextLength <= 0 Then
+        ' Clearing the box, or leaving text that is no whole number such as a lone ".", puts "0"
+        ' back, so the Integer conversions of TextBox1.Text always have a number to read. Setting
+        ' Text raises this handler again, which then takes the Else branch.
+        Dim HoubetsuMaxNum As Integer
+        If TextBox1.TextLength <= 0 OrElse Not Integer.TryParse(TextBox1.Text, HoubetsuMaxNum) Then
             TextBox1.Text = "0"
         Else
-            Dim HoubetsuMaxNum As Integer = TextBox1.Text
             ' Larger values are clamped to 6096454. The reassignment raises this handler once
             ' more, and the check then passes.
             If HoubetsuMaxNum > 6096454 Then

@@ -584,7 +584,8 @@ Partial Public Class Form1
                 If i = 0 Then
                     s = sr.ReadLine()
                 End If
-                ListBox2.Items.Add(s)
+                ' A file of the header line alone has no second line to add.
+                If s IsNot Nothing Then ListBox2.Items.Add(s)
                 i += 1
             End While
             sr.Close()

@@ -223,11 +223,22 @@ Partial Public Class Form1
             'ダウンロードするURLとファイルのパスを指定する
             wc = New System.Net.WebClient()
             'loto6
-            wc.DownloadFile("http://loto-data.example/download/loto.dat", lotod)
-            wc.Dispose()
-            'save
-            wc.DownloadFile("http://loto-data.example/download/save.dat", sav)
-            wc.Dispose()
+            Dim lotoData(), saveData() As Byte
+            Try
+                lotoData = wc.DownloadData("http://loto-data.example/download/loto.dat")
+                wc.Dispose()
+                'save
+                saveData = wc.DownloadData("http://loto-data.example/download/save.dat")
+                wc.Dispose()
+            Catch ex As System.Net.WebException
+                ' Nothing is written, so the data and the tabs stay as they were.
+                SplashScreen1.Close()
+                MessageBox.Show("ネットワークに接続されていません。" & vbCrLf & "ネットワークへの接続確認後、再度ダウンロードを行ってください。", "接続エラー")
+                Exit Sub
+            End Try
+            ' Both files are written only once both came: a failed download would delete its file.
+            File.WriteAllBytes(lotod, lotoData)
+            File.WriteAllBytes(sav, saveData)
             'データグリッドビューの内容をクリア
             DGV1.Rows.Clear()
             DGV2.Rows.Clear()
@@ -302,7 +313,12 @@ Partial Public Class Form1
             Dim wc As System.Net.WebClient
             wc = New System.Net.WebClient()
             filename = GetAppPath() + "\ver.dat"
-            wc.DownloadFile("http://loto-data.example/download/ver.dat", filename)
+            Try
+                wc.DownloadFile("http://loto-data.example/download/ver.dat", filename)
+            Catch ex As System.Net.WebException
+                MessageBox.Show("ネットワークに接続されていません。" & vbCrLf & "ネットワークへの接続確認後、再度ダウンロードを行ってください。", "接続エラー")
+                Exit Sub
+            End Try
             wc.Dispose()
             Dim Standarddata As System.IO.StreamReader
             Standarddata = New StreamReader(filename, System.Text.Encoding.GetEncoding(932))
@@ -355,9 +371,9 @@ Partial Public Class Form1
         Dim width As Integer
         ' PictureBox1にグラフを描くためのBitmapを作成する
         width = Me.Width
-        If width = 640 Then
+        If width < 800 Then
             zai = 0.79
-        ElseIf width = 800 Then
+        ElseIf width < 1024 Then
             zai = 1.0
         Else
             zai = 1.28

@@ -51,6 +51,7 @@ Public Class 周期
         Dim max As Integer = CInt(TextBox1.Text)
         ' loto holds every draw of the file; the count box max only ends the window.
         ReDim loto(5, saikou)
+        saidai = 0
         Do Until sr.Peek() <= -1
             Dim readstr As String = sr.ReadLine()
 
@@ -168,7 +169,7 @@ Public Class 周期
         Dim ti As Integer
         Dim yy, zzz As Integer
 
-        Do Until ti >= zz * 6 - 1
+        Do Until ti >= zz * 6
             yy = CInt(syuu(ti) / 10000)
             zzz = syuu(ti) - yy * 10000
 
@@ -210,7 +211,8 @@ Public Class 周期
         Do Until yy >= 43
             yy += 1
             zzz = 0
-            Do Until zzz >= ok(yy) - 1
+            ' One gap per occurrence, the first taken from the window start.
+            Do Until zzz >= ok(yy)
                 zzz += 1
                 If ComboBox1.SelectedIndex = 0 Then
                     ti = ss(yy, zzz) - ss(yy, zzz - 1)
@@ -266,13 +268,14 @@ Public Class 周期
             cnt += 1
         Loop
 
-        Do Until aa >= saidai
+        ' Runs over every row and every column, whichever are more.
+        Do Until aa >= Math.Max(saidai, 43)
             aa += 1
 
             If aa = 1 Then
                 Dim b As New System.Text.StringBuilder("周期" & aa.ToString)
                 DGV1.Rows(aa - 1).HeaderCell.Value = b.ToString
-            Else
+            ElseIf aa <= saidai Then
                 Dim b As New System.Text.StringBuilder("周期" & aa.ToString)
                 DGV1.Rows(aa - 1).HeaderCell.Value = b.ToString
             End If
@@ -344,9 +347,10 @@ Public Class 周期
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         If TextBox1.TextLength > 0 Then
-            Dim a As Integer = CInt(TextBox1.Text)
-            ' Keeps the entry within 0 to saikou.
-            If a > saikou Then
+            Dim a As Integer
+            ' Keeps the entry a whole number within 0 to saikou; other text, such as a lone ".", is
+            ' put back to saikou too.
+            If Not Integer.TryParse(TextBox1.Text, a) OrElse a > saikou Then
                 TextBox1.Text = saikou
             ElseIf a < 0 Then
                 TextBox1.Text = saikou

@@ -356,8 +356,9 @@ Public Class 連帯率
     '数字入力制限
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         If (TextBox1.TextLength > 0) Then
-            Dim kaisu As Integer = CInt(TextBox1.Text)
-            If (kaisu > saikou) Then
+            Dim kaisu As Integer
+            ' Text that is no whole number, such as a lone "." or pasted words, counts as too many.
+            If (Not Integer.TryParse(TextBox1.Text, kaisu) OrElse kaisu > saikou) Then
                 ' Setting Text raises TextChanged again, and the second pass sees saikou and
                 ' stops.
                 TextBox1.Text = saikou

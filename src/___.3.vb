@@ -39,8 +39,9 @@ Public Class 連続率
         For i As Integer = 0 To 42
             ' Cells are read as count回(pct%), and the percent is the text between "(" and "%". The
             ' grid must be filled first, which is why jun runs above.
-            temp = DGV1.Item(i, 1).Value.ToString
-            ' "－" (no such run in the range) counts as 0%, as saikako32 reads these cells.
+            temp = If(DGV1.Rows.Count > 1, DGV1.Item(i, 1).Value.ToString, "－")
+            ' "－" (no such run in the range, or no run at all: no row 1) counts as 0%, as
+            ' saikako32 reads these cells.
             If temp.Length > 1 Then
                 Dim bbb() As String = temp.Split("(")
                 Dim ccc() As String = bbb(1).Split("%")
@@ -335,9 +336,10 @@ Public Class 連続率
 
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         If TextBox1.TextLength > 0 Then
-            Dim a As Integer = TextBox1.Text
-            If a > saikou Then
-                ' A value above the total draw count, or below zero, is put back to the total.
+            Dim a As Integer
+            If Not Integer.TryParse(TextBox1.Text, a) OrElse a > saikou Then
+                ' A value above the total draw count, or below zero, or text that is no whole
+                ' number, is put back to the total.
                 TextBox1.Text = saikou
             ElseIf a < 0 Then
                 TextBox1.Text = saikou

@@ -401,13 +401,14 @@ Public Class 次出率
     End Sub
 
     ''' <summary>
-    ''' A value outside 0 to saikou is put back to saikou. Setting Text here raises this event
-    ''' again, and that second pass leaves the now-valid value alone.
+    ''' A value outside 0 to saikou, or text that is no whole number, is put back to saikou.
+    ''' Setting Text here raises this event again, and that second pass leaves the now-valid value
+    ''' alone.
     ''' </summary>
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         If TextBox1.TextLength > 0 Then
-            Dim retu As Integer = CInt(TextBox1.Text)
-            If retu > saikou Then
+            Dim retu As Integer
+            If Not Integer.TryParse(TextBox1.Text, retu) OrElse retu > saikou Then
                 TextBox1.Text = CStr(saikou)
             ElseIf retu < 0 Then
                 TextBox1.Text = CStr(saikou)

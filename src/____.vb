@@ -169,6 +169,8 @@ Public Class 予想計算
         Dim o6 As Integer = Form1.DGV1(5, 0).Value.ToString
         Dim BB As Integer = Form1.TextBox1.Text
         For i As Integer = 1 To 43
+            ' Each number starts from zero factors; an unticked number keeps them.
+            renzoku = 0 : kouki = 0 : syuuki = 0 : syuutyoudo = 0
             If CHBox(i) Then
                 Select Case i
                     Case o1, o2, o3, o4, o5, o6
@@ -569,8 +571,8 @@ Public Class 予想計算
                     Case Else
                         ' Signed decode: -507 / 100 = -5.07 gives -5, and |-507| - |-500| = 7, so
                         ' the number comes out positive for negative scores too.
-                        Dim tensuu As Integer = listno(i1) / 100
-                        Dim no2 As Integer = Math.Abs(listno(i1)) - Math.Abs(tensuu * 100)
+                        Dim tensuu As Integer = listcopy(i1) / 100
+                        Dim no2 As Integer = Math.Abs(listcopy(i1)) - Math.Abs(tensuu * 100)
                         ' The percentage of the anchor's draws that also contained no2, weighted
                         ' by this number's score.
                         Dim kakuritu1 As Double = (rentaihyou(listmae1, no2) / zensyutu(listmae1, 1)) * 100
@@ -714,14 +716,15 @@ Public Class 予想計算
 
     Private Sub ichch()
         Dim no As Integer
-        Dim kyousei1() As Integer = No1.Clone
+        ' Only the ticked numbers are ranked.
+        Dim kyousei1() As Integer = No1.Where(Function(x, n) CHBox(n + 1)).ToArray()
         Array.Sort(kyousei1)
-        ' kyousei1 is ascending by encoded score. Modes 1 and 3 keep that order; mode 2 reverses
-        ' it so the highest scores come first.
+        ' kyousei1 is ascending by encoded score. Modes 2 and 3 keep that order; mode 1 reverses
+        ' it so the highest scores (the likeliest numbers) come first.
         Select Case Form1.ComboBox11.SelectedIndex
-            Case 1, 3
+            Case 2, 3
                 Array.Sort(kyousei1)
-            Case 2
+            Case 1
                 Array.Reverse(kyousei1)
         End Select
         no = 43
@@ -744,9 +747,9 @@ Public Class 予想計算
                 no = (no + 4) / 2
         End Select
 
-        ' Marks the first no entries of the ranking as selectable and clears the rest, overriding
-        ' the CHBox values copied from Form1, so the enumeration only visits these numbers.
-        For i2 As Integer = 1 To 43
+        ' Marks the first no entries of the ranking as selectable and clears the rest, so the
+        ' enumeration only visits these numbers. Unticked numbers stay cleared.
+        For i2 As Integer = 1 To kyousei1.Length
             Dim i3 As Integer = Math.Abs(kyousei1(i2 - 1) / 100)
             Dim i4 As Integer = Math.Abs(kyousei1(i2 - 1)) - i3 * 100
             If i2 <= no Then
@@ -759,7 +762,7 @@ Public Class 予想計算
         ' without clearing it.
         If Form1.ComboBox11.SelectedIndex = 3 Then
             Array.Reverse(kyousei1)
-            For i2 As Integer = 1 To 43
+            For i2 As Integer = 1 To kyousei1.Length
                 Dim i5 As Integer = Math.Abs(kyousei1(i2 - 1) / 100)
                 Dim i6 As Integer = Math.Abs(kyousei1(i2 - 1)) - i5 * 100
                 If i2 <= no Then
@@ -1271,9 +1274,9 @@ Public Class 予想計算
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Timer1.Stop()
         Panel1.Visible = False
-        ' kekka.dat exists only if keisan02 wrote at least one combination. Otherwise the form
-        ' turns into an error notice, and Button3 becomes OK.
-        If System.IO.File.Exists(suujikekka) = True Then
+        ' kekka.dat exists only if keisan02 wrote at least one combination. Otherwise, or when the
+        ' run failed on the way, the form turns into an error notice, and Button3 becomes OK.
+        If e.Error Is Nothing AndAlso System.IO.File.Exists(suujikekka) = True Then
             sort()
             hyouji()
         Else

@@ -42,6 +42,11 @@ Public Class CheckResultTests
                    f.Button14.PerformClick()
                    Assert.Empty(f.ListBox2.Items)
                    Assert.False(f.Button16.Enabled)
+                   ' A Shift_JIS file of its heading alone adds nothing.
+                   File.WriteAllLines(more, {"見出し"}, Encoding.GetEncoding(932))
+                   UI.AnswerFile(more)
+                   f.Button13.PerformClick()
+                   Assert.Empty(f.ListBox2.Items)
                End Sub)
     End Sub
 End Class

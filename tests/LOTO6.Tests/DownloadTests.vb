@@ -35,8 +35,18 @@ Public Class DownloadTests
                    Assert.Equal(4, f.DGV32.Rows.Count)
                    Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is LOTO6.SplashScreen1)
                    ' A second download counts the draws once, not twice (zensyutuLoad leaves out the oldest).
+                   ' Without 次出率 (box 47) the numbers not in the latest draw score below zero, and お任せ
+                   ' still ranks all 43.
+                   f.CheckBox47.Checked = False
                    f.データダウンロードToolStripMenuItem.PerformClick()
                    Assert.Equal(319 * 6, Enumerable.Range(1, 43).Sum(Function(n) f.zensyutu(n, 1)))
+                   f.B18.PerformClick()
+                   Assert.All(Enumerable.Range(-4, 10), Sub(v) Assert.Equal(4, Enumerable.Range(1, 43).Count(Function(n) f.Tar(n) = v)))
+                   ' A failed download says so and keeps the data.
+                   File.Delete(Path.Combine(served, "loto.dat"))
+                   Assert.Contains("接続エラー", UI.Said(Sub() f.データダウンロードToolStripMenuItem.PerformClick()))
+                   Assert.Equal(draws, File.ReadAllLines(Path.Combine(UI.Data, "loto.dat"), Encoding.GetEncoding(932)))
+                   Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(x) TypeOf x Is LOTO6.SplashScreen1)
                End Sub)
     End Sub
 
@@ -53,6 +63,8 @@ Public Class DownloadTests
                    f.VerUPToolStripMenuItem.PerformClick()
                    Assert.Contains("更新されています", said.ToString)
                    Assert.False(File.Exists(Path.Combine(UI.Folder, "ver.dat")))
+                   File.Delete(Path.Combine(served, "ver.dat"))
+                   Assert.Contains("接続エラー", UI.Said(Sub() f.VerUPToolStripMenuItem.PerformClick()))
                End Sub)
     End Sub
 End Class

@@ -100,6 +100,8 @@ Public Class PredictionTests
                    Assert.Equal("0", f.TextBox1.Text)
                    f.TextBox1.Text = "9999999"
                    Assert.Equal("6096454", f.TextBox1.Text)
+                   f.TextBox1.Text = "."
+                   Assert.Equal("0", f.TextBox1.Text)
                    Dim letter As New KeyPressEventArgs("a"c)
                    GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.TextBox1, {letter})
                    Assert.True(letter.Handled)
@@ -114,9 +116,13 @@ Public Class PredictionTests
                    For n As Integer = 1 To 43
                        CType(f.Controls.Find("TrackBar" & n, True)(0), TrackBar).Value = If(favoured.Contains(n), 5, -5)
                    Next
-                   ' 出にくい数字優先 keeps the highest scores.
-                   Dim p As LOTO6.予想計算 = UI.Predict(f, 2, 1)
-                   Assert.All(favoured, Sub(n) Assert.True(p.CHBox(n), n & " not kept"))
+                   ' 出やすい数字優先 keeps the highest scores of the ticked numbers, 出にくい数字優先 the lowest.
+                   f.CheckBox38.Checked = False
+                   Dim p As LOTO6.予想計算 = UI.Predict(f, 1, 1)
+                   Assert.Equal({True, True, True, True, True, False}, favoured.Select(Function(n) p.CHBox(n)))
+                   p.Close()
+                   p = UI.Predict(f, 2, 1)
+                   Assert.All(favoured, Sub(n) Assert.False(p.CHBox(n), n & " kept"))
                    p.Close()
                End Sub)
     End Sub

@@ -52,6 +52,8 @@ Public Class StartTests
                    f.ComboBox5.SelectedIndex = 1
                    f.TextBox1.Text = "7"
                    f.ToolStripMenuItem3.PerformClick()
+                   ' The small window, dragged a little wider, comes back small.
+                   f.Width = 700
                    f.終了XToolStripMenuItem.PerformClick()
                    Assert.False(f.Visible)
                    Assert.Equal("3,True", File.ReadAllLines(Path.Combine(UI.Data, "save.dat"))(4))

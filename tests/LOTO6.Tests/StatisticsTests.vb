@@ -79,6 +79,15 @@ Public Class StatisticsTests
                        c.ComboBox1.SelectedIndex = range.Index
                        Assert.Equal("", UI.Said(Sub() c.Button1.PerformClick()))
                        Assert.Equal(range.Draws * 6, counted())
+                       ' Each sighting of a number is one gap in its column.
+                       Assert.Equal(counted(), c.DGV1.Rows.Cast(Of DataGridViewRow).SelectMany(Function(r) r.Cells.Cast(Of DataGridViewCell)).Sum(Function(x) Count(x.Value)))
+                   Next
+                   ' Text that is no count is put back to all the draws.
+                   f.TabControl1.SelectedTab = f.TabPage2
+                   f.Button5.PerformClick()
+                   For Each box As TextBox In {n.TextBox1, p.TextBox1, c.TextBox1, Global.LOTO6.My.MyProject.Forms.連続率.TextBox1}
+                       box.Text = "."
+                       Assert.Equal("300", box.Text)
                    Next
                End Sub)
     End Sub
@@ -111,8 +120,13 @@ Public Class StatisticsTests
 
     <Fact>
     Public Sub TheUpdateButtonsRecomputeWithTheRangeOfTheirGroup()
+        ' The last five draws share no number with the draw before.
+        Dim draws() As String = UI.Draws(300)
+        For d As Integer = 296 To 300
+            draws(d) = d & "," & String.Join(",", Enumerable.Range(d * 6 - 1776 + 1, 7).Select(Function(x) x.ToString("00")))
+        Next
         UI.Run(Sub()
-                   Dim f As LOTO6.Form1 = UI.Start(UI.Draws(300))
+                   Dim f As LOTO6.Form1 = UI.Start(draws)
                    f.TabControl1.SelectedTab = f.TabPage1
                    ' 05回: no pair or follow-up can have been counted more than five times.
                    f.COB1.SelectedIndex = 1
@@ -131,10 +145,12 @@ Public Class StatisticsTests
                    Assert.Equal(3, f.DGV4.Rows.Count)
                    Assert.NotEqual(all, cycles())
                    f.TabControl1.SelectedTab = f.TabPage2
+                   ' 05回 holds no run.
                    f.COB4.SelectedIndex = 1
                    f.BT4.PerformClick()
                    Assert.Equal(1, f.saikakoCMB(4))
-                   Assert.InRange(Enumerable.Range(1, f.DGV21.Rows.Count - 1).Sum(Function(r) Count(f.DGV21(0, r).Value)), 0, 5)
+                   Assert.Equal(2, f.DGV21.Rows.Count)
+                   Assert.EndsWith("平均連続率0.0%", f.Label98.Text)
                End Sub)
     End Sub
 End Class
