@@ -1,4 +1,4 @@
-Imports System.IO
+Imports System.IO 'Streamクラスがある名前空間
 Imports System.Text
 Imports System.Drawing.Printing
 
