@@ -20,9 +20,6 @@ Partial Public Class Form1
         ' same index. Otherwise one control's size gets paired with another control's position.
         ' Indices go up to 340, so both need room for at least 341 entries.
         sp(0) = B1.Size
-        ' Size and Point are structures, so each assignment stores a copy, and later changes to a
-        ' control do not alter what was stored. Size is the outer size including any border, not
-        ' ClientSize.
         sp(1) = B10.Size
         sp(2) = B11.Size
         sp(3) = B12.Size
@@ -367,10 +364,6 @@ Partial Public Class Form1
         sp(338) = GroupBox25.Size
         sp(339) = GroupBox26.Size
         sp(340) = GroupBox27.Size
-        ' Location is measured from the top-left of the control's parent container, not from the
-        ' form. For example, a Label at (10, 20) inside a GroupBox that sits directly on the form
-        ' at (100, 50) shows at (110, 70) in the form's client area, but lp stores (10, 20). Any
-        ' scaling of these points therefore works from each parent's origin.
         lp(0) = B1.Location
         lp(1) = B10.Location
         lp(2) = B11.Location

@@ -11,10 +11,6 @@ Partial Public Class Form1
     Public ini As String = GetAppPath() & "\data\settei.ini"
     Public ini2 As String = GetAppPath() & "\data\settei2.ini"
 
-    ''' <summary>
-    ''' VB array bounds are upper indices, so this holds 7 by 101 values; the other arrays here
-    ''' follow the same rule, e.g. CHBox has 49 slots, 0 through 48.
-    ''' </summary>
     Public kako(6, 100) As Integer
     Public CHBox(48) As Boolean
     Public Tar(48) As Integer
@@ -52,10 +48,6 @@ Partial Public Class Form1
 
     Public sp(340) As System.Drawing.Size
     Public lp(340) As System.Drawing.Point
-    ''' <summary>
-    ''' The array is String, so these initializers are kept as the text "False" and "0", not as a
-    ''' Boolean and an Integer.
-    ''' </summary>
     Public list3() As String = {False, 0}
     Public list4() As String = {False, 0}
 
@@ -69,7 +61,6 @@ Partial Public Class Form1
     ''' <param name="disposing">マネージ リソースを破棄する場合は true を指定し、その他の場合は false を指定します。</param>
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Finally makes the base Dispose run even if disposing the components throws.
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()

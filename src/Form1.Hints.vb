@@ -154,11 +154,6 @@ Partial Public Class Form1
         Me.SSL1.Text = "クリックにより変更します。【赤：使用する　青：使用しない】"
     End Sub
 
-    ''' <summary>
-    ''' TrackBar1 to TrackBar48 all show the same slider hint about adjusting priority. The
-    ''' EventArgs parameter is accepted through relaxed delegate conversion, since the mouse
-    ''' position is not needed.
-    ''' </summary>
     Private Sub TrackBar1_MouseMove(sender As Object, e As EventArgs) Handles TrackBar1.MouseMove
         Me.SSL1.Text = "バーをスライドさせ優先度を調整します。"
     End Sub
@@ -351,9 +346,6 @@ Partial Public Class Form1
         Me.SSL1.Text = "バーをスライドさせ優先度を調整します。"
     End Sub
 
-    ''' <summary>
-    ''' An empty string clears the status bar, so an old hint does not stay shown over this label.
-    ''' </summary>
     Private Sub Labe1_MouseMove(sender As Object, e As MouseEventArgs) Handles Labe1.MouseMove
         Me.SSL1.Text = ""
     End Sub
@@ -373,9 +365,6 @@ Partial Public Class Form1
         Me.SSL1.Text = ""
     End Sub
 
-    ''' <summary>
-    ''' This runs on Paint, not on mouse movement, so the text is set whenever the panel repaints.
-    ''' </summary>
     Private Sub Panel3_Paint(sender As Object, e As PaintEventArgs) Handles Panel3.Paint
         Me.SSL1.Text = "優先度を一遍に変更します。"
     End Sub
@@ -462,13 +451,8 @@ Partial Public Class Form1
             Me.SFD1.FileName = (saikou + 1).ToString + "_master"
 
             Dim sd As DialogResult = Me.SFD1.ShowDialog()
-            ' Cancelling or closing the dialog leaves the disk untouched.
             If sd = Windows.Forms.DialogResult.OK Then
-                ' The path field is overwritten on every confirmed save, so it always holds the
-                ' last chosen file.
                 Me.path = Me.SFD1.FileName
-                ' False means an existing file is replaced, not appended to. Code page 65001 is
-                ' UTF-8, so the Japanese header keeps its characters.
                 Dim sw As New System.IO.StreamWriter(Me.path, False, System.Text.Encoding.GetEncoding(65001))
                 ' The header names three columns: number, output count and priority. Every data
                 ' line below must keep that order.
@@ -478,24 +462,13 @@ Partial Public Class Form1
                 ' for number j + 10 * i, so DGV51 must have at least ten columns.
                 For i As Integer = 0 To Me.DGV51.Rows.Count - 1
                     For j As Integer = 0 To 9
-                        ' For example, row 0, column 7 gives 7, and row 4, column 3 gives 43.
                         Dim num As Integer = j + (i * 10)
-                        ' Cell (0, 0) maps to 0 and cells past 43 map to 44 and up, so both are
-                        ' skipped. Only 1 to 43 reach the file, and Tar must have an element at
-                        ' index 43 or above.
                         If num >= 1 And num <= 43 Then
-                            ' The format "00" pads single digits, so 7 is written as "07". Calling
-                            ' ToString on the cell value needs every cell for 1 to 43 to hold a
-                            ' value; an empty cell stops the write with an exception.
                             dat = New StringBuilder(num.ToString("00") & "," & Me.DGV51.Item(j, i).Value.ToString & "," & Tar(num).ToString)
-                            ' The StringBuilder goes through WriteLine(Object), which writes its
-                            ' text followed by a line break.
                             sw.WriteLine(dat)
                         End If
                     Next j
                 Next i
-                ' Close flushes the buffered lines to disk. Without it the file can be left short
-                ' or empty.
                 sw.Close()
             End If
         End If

@@ -3,8 +3,7 @@ Partial Public Class Form1
 
 
     ''' <summary>
-    ''' Counts over every DGV1 row except the last one. Every cell must hold an integer string, or
-    ''' the implicit conversion throws.
+    ''' Counts over every DGV1 row except the last one.
     ''' </summary>
     Private Sub zensyutuLoad()
         ReDim zensyutu(43, 1)

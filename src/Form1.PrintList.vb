@@ -38,10 +38,6 @@ Partial Public Class Form1
     End Sub
 
 
-    ''' <summary>
-    ''' Adding or removing rows, or editing any cell, triggers a full recount so the labels track
-    ''' the grid.
-    ''' </summary>
     Private Sub DGV_RowsAdded(sender As Object, e As DataGridViewRowsAddedEventArgs) Handles DGV.RowsAdded
 
         DGVCount()
@@ -57,10 +53,6 @@ Partial Public Class Form1
         DGVCount()
     End Sub
 
-    ''' <summary>
-    ''' A drag starts only when the left press lands on an item; IndexFromPoint gives -1 on empty
-    ''' space.
-    ''' </summary>
     Private Sub ListBox4_MouseDown(sender As Object, e As MouseEventArgs) Handles ListBox4.MouseDown
         If e.Button = MouseButtons.Left Then
             Dim lb As ListBox = DirectCast(sender, ListBox)
@@ -87,9 +79,6 @@ Partial Public Class Form1
         End If
     End Sub
 
-    ''' <summary>
-    ''' Only string data is accepted, so drops in other formats are refused.
-    ''' </summary>
     Private Sub DGV_DragEnter(sender As Object, e As DragEventArgs) Handles DGV.DragEnter
         If e.Data.GetDataPresent(GetType(String)) Then
             e.Effect = DragDropEffects.Move

@@ -302,24 +302,16 @@ Partial Public Class Form1
 
         '優先度ラベル表示
         For i As Integer = 1 To 48
-            ' The starting value is always replaced, because the three cases below cover every
-            ' integer: negative, positive and zero.
             Dim LBL As String = TrackBar(i)
             Dim Q As Integer = TrackBar(i)
             Select Case Q
                 Case Is < 0
-                    ' Math.Abs is needed because the full-width minus already carries the sign.
-                    ' For -3 this gives "－3"; without Abs it would read "－-3".
                     LBL = "－" + Math.Abs(TrackBar(i)).ToString
                 Case Is > 0
-                    ' ToString of a positive Integer has no sign of its own, so +4 shows as "＋4".
                     LBL = "＋" + TrackBar(i).ToString
                 Case Is = 0
-                    ' Zero gets "±" as its prefix, so it shows as "±0".
                     LBL = "±" + TrackBar(i).ToString
             End Select
-            ' Number i is written to the label with the same number, Label1 through Label48.
-            ' Adding a number means adding both a case here and a matching slot in the arrays.
             Select Case i
                 Case 1
                     Label1.Text = LBL
@@ -425,15 +417,9 @@ Partial Public Class Form1
 
         '優先度リスト表示
         Dim i1 As Integer
-        ' In VB, LIST(10) means an upper bound of 10. That gives 11 slots, 0 to 10, one per
-        ' priority level from -5 to +5.
         Dim LIST(10) As Integer
         For i1 = 1 To 48
-            ' Adding 5 shifts a priority in -5..+5 onto an index in 0..10. For example, -5 becomes
-            ' 0, 0 becomes 5 and +3 becomes 8. A Tar value outside -5..+5 would give an index
-            ' outside 0..10 and throw IndexOutOfRangeException.
             Dim Q As Integer = Tar(i1) + 5
-            ' Each of the 48 numbers adds exactly one count, so the 11 counts always sum to 48.
             LIST(Q) += 1
         Next
         ' The lines run from +5 down to -5, so the indices are read in reverse, 10 down to 0. Each
@@ -449,8 +435,6 @@ Partial Public Class Form1
                                                 "－3： " + LIST(2).ToString + vbCrLf + _
                                                 "－4： " + LIST(1).ToString + vbCrLf + _
                                                 "－5： " + LIST(0).ToString)
-        ' The summary goes to Labe1, which is a different control from Label1, the label for
-        ' number 1.
         Labe1.Text = sb.ToString
     End Sub
     ''' <summary>
@@ -459,8 +443,6 @@ Partial Public Class Form1
     ''' such as from the group buttons, so every programmatic change triggers a full redraw.
     ''' </summary>
     Private Sub TrackBar1_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged
-        ' This assignment must come before the call. trackC reads only the TrackBar array, so
-        ' calling it first would display the previous value.
         TrackBar(1) = TrackBar1.Value
         Call trackC()
     End Sub
@@ -764,8 +746,6 @@ Partial Public Class Form1
     ''' Resets numbers 1 to 10 to priority 0. Numbers outside this group keep their values.
     ''' </summary>
     Private Sub B2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B2.Click
-        ' The string "0" is converted implicitly to the Integer 0. This assignment compiles only
-        ' with Option Strict Off.
         TrackBar1.Value = "0"
         TrackBar2.Value = "0"
         TrackBar3.Value = "0"

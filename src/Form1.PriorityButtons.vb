@@ -2,7 +2,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     Private Sub B5_Click(sender As Object, e As EventArgs) Handles B5.Click
-        ' The string "0" is converted to the Integer 0 on assignment.
         TrackBar11.Value = "0"
         TrackBar12.Value = "0"
         TrackBar13.Value = "0"
@@ -17,8 +16,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub B6_Click(sender As Object, e As EventArgs) Handles B6.Click
-        ' Each step is guarded because setting TrackBar.Value outside Minimum to Maximum throws
-        ' ArgumentOutOfRangeException. A slider already at 5 stays where it is.
         If TrackBar11.Value < 5 Then
             TrackBar11.Value += 1
         End If
@@ -52,7 +49,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub B7_Click(sender As Object, e As EventArgs) Handles B7.Click
-        ' The same guard works downward, so a slider at -5 stays there instead of throwing.
         If TrackBar21.Value > -5 Then
             TrackBar21.Value -= 1
         End If
@@ -304,13 +300,10 @@ Partial Public Class Form1
 
     Private Sub B17_Click(sender As Object, e As EventArgs) Handles B17.Click
         Dim i As Integer
-        ' There are 48 slots, with indexes 0 to 47, one for each slider from TrackBar1 to
-        ' TrackBar48 in order.
         Dim x(47) As Integer
 
         Dim r As New Random
         While i < 48
-            ' Random.Next excludes its upper bound, so each value lies between -5 and 5 inclusive.
             x(i) = r.Next(-5, 6)
             i += 1
         End While
@@ -381,8 +374,6 @@ Partial Public Class Form1
         ' osusume must hold at least 43 entries. Only the first 43 after sorting are read.
         While i < 43
             Dim row As Integer
-            ' "/" is floating division and the Integer assignment rounds to nearest, so row is the
-            ' rounded hundreds part of the magnitude. For -1234, 12.34 rounds to 12.
             row = Math.Abs(osusume(i) / 100)
             Dim lank As Integer
             ' The last two digits minus one give the zero-based slider index. For 1234, 1234 -
@@ -483,14 +474,10 @@ Partial Public Class Form1
         Dim walk As Integer
         Dim n As Integer
         Dim keizi As Integer
-        ' sumc is a local, so it starts at 0 on every call and nothing carries over between runs.
         Dim sumc As Double
         While walk < 5
             Dim walk2 As Integer = 0
             While walk2 < 6
-                ' The cell text is converted to Integer implicitly. An empty cell's Value is
-                ' Nothing, and ToString then throws. n is 1-based, so column n - 1 of DGV22 holds
-                ' its value.
                 n = DGV1.Item(walk2, walk).Value.ToString
                 keizi = DGV22.Item(n - 1, 0).Value.ToString
                 sumc = sumc + keizi
@@ -548,15 +535,10 @@ Partial Public Class Form1
             Dim s As String
             ListBox2.Items.Clear()
             path = OFD1.FileName
-            ' Code page 65001 is UTF-8. The list is cleared first, so this load replaces any
-            ' earlier entries.
             Dim sr As New System.IO.StreamReader(path, System.Text.Encoding.GetEncoding(65001))
 
-            ' The first line is read and discarded as a header. On an empty file it returns
-            ' Nothing and the loop below does not run.
             s = sr.ReadLine()
 
-            ' Peek returns -1 at the end of the stream, so reading stops after the last line.
             While sr.Peek() > -1
                 s = sr.ReadLine()
                 ListBox2.Items.Add(s)

@@ -35,13 +35,6 @@ Partial Public Class Form1
                 fx = 1.28 : fy = 1.28
 
         End Select
-        ' Each coordinate is a Double after the multiply, and System.Drawing.Point takes Integer
-        ' arguments. This compiles only because Option Strict is Off, which makes the narrowing
-        ' implicit. That conversion rounds to the nearest whole number, with an exact .5 going to
-        ' the even neighbour, rather than truncating. A product outside the Integer range would
-        ' throw OverflowException before the control is moved. The pairing of control and lp index
-        ' is fixed only by the literal on each line, so moving a line up or down does not change
-        ' which stored point that control receives. Changing the index on a line does.
         Me.B1.Location = New System.Drawing.Point(lp(0).X * fx, lp(0).Y * fy)
         Me.B10.Location = New System.Drawing.Point(lp(1).X * fx, lp(1).Y * fy)
         Me.B11.Location = New System.Drawing.Point(lp(2).X * fx, lp(2).Y * fy)
@@ -170,10 +163,6 @@ Partial Public Class Form1
         Me.DGV32.Location = New System.Drawing.Point(lp(114).X * fx, lp(114).Y * fy)
         Me.DGV4.Location = New System.Drawing.Point(lp(115).X * fx, lp(115).Y * fy)
         Me.DGV51.Location = New System.Drawing.Point(lp(116).X * fx, lp(116).Y * fy)
-        ' For a control placed inside a container such as a group box or panel, Location is
-        ' measured from that container's corner, not the form's. Such a control's stored point is
-        ' scaled in the container's coordinates, and the container itself is moved by its own
-        ' entry.
         Me.GroupBox1.Location = New System.Drawing.Point(lp(117).X * fx, lp(117).Y * fy)
         Me.GroupBox10.Location = New System.Drawing.Point(lp(118).X * fx, lp(118).Y * fy)
         Me.GroupBox11.Location = New System.Drawing.Point(lp(119).X * fx, lp(119).Y * fy)
@@ -382,10 +371,7 @@ Partial Public Class Form1
         Me.TrackBar9.Location = New System.Drawing.Point(lp(314).X * fx, lp(314).Y * fy)
         ' From this line on, the alphabetical run ends and the entries continue in a separate list
         ' of their own. ListBox3, DGV, Button12, the later labels and the later group boxes all
-        ' take indices after 314 rather than slots next to their namesakes above. The highest
-        ' index read is 340, so lp must hold at least 341 entries. With a shorter store, indexing
-        ' fails partway through, and every control assigned before that line has already moved
-        ' while the rest stay where they were.
+        ' take indices after 314 rather than slots next to their namesakes above.
         Me.ListBox3.Location = New System.Drawing.Point(lp(315).X * fx, lp(315).Y * fy)
         Me.ListBox4.Location = New System.Drawing.Point(lp(316).X * fx, lp(316).Y * fy)
         Me.DGV.Location = New System.Drawing.Point(lp(317).X * fx, lp(317).Y * fy)

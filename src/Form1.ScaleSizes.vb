@@ -30,12 +30,6 @@ Partial Public Class Form1
             H = 1.28
 
     End Select
-    ' The Double product is narrowed to Integer when passed to New Size and rounded to the nearest
-    ' whole pixel. For a stored width of 75, that gives 59 at 640 (59.25), 75 at 800 and 96
-    ' at 1024. Each control is paired with a fixed index in sp, so sp must already be filled in
-    ' this same order before this runs. The index numbers are not a plain running count of these
-    ' lines; B1 reads 0 but Button11 reads 24. Keep each pairing by its index when adding,
-    ' removing or reordering lines.
     B1.Size = New Size(sp(0).Width * W, sp(0).Height * H)
     B10.Size = New Size(sp(1).Width * W, sp(1).Height * H)
     B11.Size = New Size(sp(2).Width * W, sp(2).Height * H)
@@ -349,10 +343,7 @@ Partial Public Class Form1
     TrackBar8.Size = New Size(sp(313).Width * W, sp(313).Height * H)
     TrackBar9.Size = New Size(sp(314).Width * W, sp(314).Height * H)
     ' From here on, the indices continue the run from 315 and no longer follow the alphabetical
-    ' order of the lines above. The highest index read is 340, so sp needs at least 341 entries.
-    ' If sp is shorter, the first missing index throws, and every control above that line has
-    ' already been resized, leaving the form partly scaled. A new control added here takes the
-    ' next index after 340, and sp must be extended to match.
+    ' order of the lines above.
     ListBox3.Size = New Size(sp(315).Width * W, sp(315).Height * H)
     ListBox4.Size = New Size(sp(316).Width * W, sp(316).Height * H)
     DGV.Size = New Size(sp(317).Width * W, sp(317).Height * H)

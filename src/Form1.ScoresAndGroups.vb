@@ -115,8 +115,6 @@ Partial Public Class Form1
 
             Select Case Tarhara
                 Case Is < heikin
-                    ' Multiplying by 10 before the Integer assignment rounds to one decimal, which
-                    ' the division by 10 then restores: 3.14 becomes 31, then 3.1.
                     Goukei = (heikin - Tarhara) * Rnum * 10
                     Hantei = Goukei / 10
                 Case Is > heikin
@@ -128,7 +126,6 @@ Partial Public Class Form1
 
             DGV22(J, 0).Value = Hantei.ToString
 
-            ' A one-character result such as "8" or "0" is padded to "8.0".
             If DGV22(J, 0).Value.ToString.Count = 1 Then DGV22(J, 0).Value = DGV22(J, 0).Value.ToString + ".0"
 
 
@@ -142,9 +139,6 @@ Partial Public Class Form1
 
         For J = 0 To 42
 
-            ' CInt rounds to the nearest whole number rather than truncating. It still recovers
-            ' the sum here because the packed index is at most 42, so the fraction stays below
-            ' 0.5.
             Dim A As Integer = CInt(SaikaArray(J) / 100)
             Dim B As Integer = SaikaArray(J) - A * 100
             Dim sb As New StringBuilder((J + 1).ToString + "位")

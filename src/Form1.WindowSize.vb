@@ -6,8 +6,6 @@ Partial Public Class Form1
     Private Sub ToolStripMenuItem3_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItem3.Click
         ' Reselecting the ticked entry does nothing.
         If Not ToolStripMenuItem3.Checked Then
-            ' MinimumSize goes first because Size is clamped to the current minimum, so shrinking
-            ' would stop at the old limit. A 500x400 base gives 400x320.
             Me.MinimumSize = New Size(CInt(win.Width * 0.8), CInt(win.Height * 0.8))
             Me.Size = New Size(CInt(win.Width * 0.8), CInt(win.Height * 0.8))
             sizechng()
