@@ -13,13 +13,10 @@ Partial Public Class チェックツール
 
         If DR = DialogResult.OK Then
             Dim FN As String = SFD1.FileName
-            ' Code page 65001 is UTF-8. Passing False overwrites an existing file instead of
-            ' appending.
             Dim SW As New StreamWriter(FN, False, System.Text.Encoding.GetEncoding(65001))
 
 
-            ' The first line holds the row count of DGV1 plus columns 0–6 of its first row. Any
-            ' empty cell read here or below throws on ToString before the file is closed.
+            ' The first line holds the row count of DGV1 plus columns 0–6 of its first row.
             SW.WriteLine(Form1.DGV1.Rows.Count.ToString + "回," + Form1.DGV1.Item(0, 0).Value.ToString + "," + Form1.DGV1.Item(1, 0).Value.ToString + "," + Form1.DGV1.Item(2, 0).Value.ToString + "," + Form1.DGV1.Item(3, 0).Value.ToString + "," + Form1.DGV1.Item(4, 0).Value.ToString + "," + Form1.DGV1.Item(5, 0).Value.ToString + "," + Form1.DGV1.Item(6, 0).Value.ToString)
 
             SW.WriteLine("連帯率")
@@ -92,8 +89,7 @@ Partial Public Class チェックツール
                 Dim Threesp = Secsp(1).Split("%")
                 Dim jit2 As Integer = CInt(Threesp(0))
                 ' This adds the whole-number percentage found between "(" and "%" in the cell. For
-                ' example, number 7 with rates summing to 15 becomes 15*100+7 = 1507. Six rates of
-                ' up to 100 each stay well inside Integer range.
+                ' example, number 7 with rates summing to 15 becomes 15*100+7 = 1507.
                 RS(j) = RS(j) + jit2 * 100
             Next
         Next
@@ -101,9 +97,6 @@ Partial Public Class チェックツール
         Array.Sort(RS)
 
         Dim UraD1(9) As Integer
-        ' CInt rounds rather than truncates. This gives the score only because the packed number
-        ' is at most 43, so the fraction stays below .5. For example, 1507/100 = 15.07 rounds to
-        ' 15.
         UraD1(0) = CInt(RS(42) / 100)
         UraD1(1) = CInt(RS(41) / 100)
         UraD1(2) = CInt(RS(40) / 100)
@@ -161,8 +154,6 @@ Partial Public Class チェックツール
             KAZU(6) = Form1.DGV1.Item(6, 0).Value.ToString
 
             Dim Jba2(5) As Integer
-            ' Multiplying the string by 1 converts it to a number before CInt. An entry that is
-            ' not numeric throws here.
             Jba2(0) = CInt(KAZU(0) * 1)
             Jba2(1) = CInt(KAZU(1) * 1)
             Jba2(2) = CInt(KAZU(2) * 1)

@@ -74,9 +74,6 @@ Partial Public Class チェックツール
     Public butt As Integer
 
 
-    ''' <summary>
-    ''' Returns the folder that holds the running assembly.
-    ''' </summary>
     Public Shared Function GetAppPath() As String
         Return System.IO.Path.GetDirectoryName( _
             System.Reflection.Assembly.GetExecutingAssembly().Location)
@@ -95,7 +92,6 @@ Partial Public Class チェックツール
             End If
             Dim si As Integer = 0
             Dim sn As String = OFD1.FileName
-            ' Code page 65001 is UTF-8.
             Dim sr As New StreamReader(sn, System.Text.Encoding.GetEncoding(65001))
             ' The first line is read and thrown away as a header. A file with only one line adds
             ' nothing.
@@ -191,7 +187,6 @@ Partial Public Class チェックツール
         Dim ssx2 As DialogResult = SFD1.ShowDialog()
         If ssx2 = Windows.Forms.DialogResult.OK Then
             Dim xfilename As String = SFD1.FileName
-            ' False overwrites any existing file instead of appending.
             Dim sw As New StreamWriter(xfilename, False, System.Text.Encoding.GetEncoding(65001))
 
             Dim j As Integer
@@ -223,11 +218,8 @@ Partial Public Class チェックツール
             Dim stx(6) As Integer
 
             For i = 0 To Form1.DGV1.Rows.Count - 1
-                ' ReDim gives fresh zeroed arrays, so each row's tallies start at 0.
                 ReDim num(5)
                 ReDim stx(6)
-                ' Each of the first six cells must hold an integer, because it is converted from
-                ' its string form.
                 num(0) = Form1.DGV1.Item(0, i).Value.ToString
                 num(1) = Form1.DGV1.Item(1, i).Value.ToString
                 num(2) = Form1.DGV1.Item(2, i).Value.ToString

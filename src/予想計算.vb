@@ -83,8 +83,7 @@ Public Class 予想計算
         End If
 
         ' Results are appended, and kekka.dat existing at completion means at least one
-        ' combination passed. So files from a previous run must go first. File.Delete does not
-        ' throw when the file is absent.
+        ' combination passed. So files from a previous run must go first.
         File.Delete(suujikekka)
         File.Delete(junnikekka)
 
@@ -93,7 +92,7 @@ Public Class 予想計算
         CHBoxLoad()
 
         ' Tables from the last completed run are reused while CB1's selection matches the one
-        ' recorded at completion. Clone gives this form its own copies of these Integer arrays.
+        ' recorded at completion.
         If Form1.CB1CH = Form1.CB1.SelectedIndex Then
             rentaihyou = Form1.rentaihyou.Clone
             syuukihyou = Form1.syuukihyou.Clone
@@ -235,9 +234,6 @@ Public Class 予想計算
                                 Dim jisyutu5 As Integer = jisyutuhyou(o5, i)
                                 Dim jisyutu6 As Integer = jisyutuhyou(o6, i)
                                 Dim jisyutubunbo As Integer = zensyutu(i, 1)
-                                ' Integer / Integer is floating division in VB, so zensyutu(i, 1)
-                                ' = 0 yields Infinity or NaN here rather than an exception. The
-                                ' Integer conversion of the score later fails on it.
                                 Dim jisyutu1ritu As Double = (jisyutu1 / jisyutubunbo)
                                 Dim jisyutu2ritu As Double = (jisyutu2 / jisyutubunbo)
                                 Dim jisyutu3ritu As Double = (jisyutu3 / jisyutubunbo)
@@ -548,9 +544,6 @@ Public Class 予想計算
             Dim listcopy() As Integer = listno.Clone
             Array.Sort(listno)
             Array.Reverse(listno)
-            ' Decoding relies on the number being at most 43: |x| / 100 then has a fractional part
-            ' of at most .43, so VB's rounding Integer conversion lands on the score. Example:
-            ' 14407 / 100 = 144.07 gives 144, and 14407 - 14400 = 7.
             Dim listmae2 As Integer = Math.Abs(listno(0)) / 100
             Dim listmae1 As Integer = Math.Abs(listno(0)) - listmae2 * 100
 

@@ -124,8 +124,6 @@ Public Class 周期
         Dim ij As Integer
         Dim xz As Integer
         Do Until ij >= zz * 6
-            ' CInt rounds the Double quotient, so decoding holds only while draw positions stay
-            ' below 5000: 70483 / 10000 = 7.0483 gives 7.
             xz = CInt(syuu(ij) / 10000)
 
             Dim ndx As Integer = syuu(ij) - xz * 10000
@@ -255,8 +253,6 @@ Public Class 周期
                 Dim sc As Integer = hyou(cnt, bb)
                 Dim sco As Integer = ok(cnt)
                 If sc > 0 Then
-                    ' Share of this number's occurrences. CInt rounds half to even, e.g. 3 of 8
-                    ' gives 37.5, shown as 38.
                     Dim r As Integer = CInt(sc / sco * 100)
                     DGV1(cnt - 1, bb - 1).Value = sc.ToString & "回(" & r.ToString & "%)"
                 Else

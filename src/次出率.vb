@@ -45,8 +45,6 @@ Public Class 次出率
         Me.TopMost = True
     End Sub
     Private Sub sai()
-        ' saikou is set before TextBox1.Text because setting the text raises TextChanged, which
-        ' clamps the value against saikou.
         saikou = Form1.saikou
         TextBox1.Text = CStr(saikou)
         Dim i As Integer
@@ -297,8 +295,6 @@ Public Class 次出率
         Dim eqab As String
 
         While (row < 43)
-            ' CInt rounds, but the number part is at most 43/100, which is below 0.5. So this
-            ' always gives back the count, and hanteika is the number.
             hantei = CInt(setab(row) / 100)
             hanteika = setab(row) - (hantei * 100)
             DGV1.Rows.Add()
@@ -400,11 +396,6 @@ Public Class 次出率
         End If
     End Sub
 
-    ''' <summary>
-    ''' A value outside 0 to saikou, or text that is no whole number, is put back to saikou.
-    ''' Setting Text here raises this event again, and that second pass leaves the now-valid value
-    ''' alone.
-    ''' </summary>
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         If TextBox1.TextLength > 0 Then
             Dim retu As Integer

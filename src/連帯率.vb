@@ -1,8 +1,5 @@
 Public Class 連帯率
 
-    ''' <summary>
-    ''' Files are located next to the executing assembly, not the current directory.
-    ''' </summary>
     Shared Function GetAppPath() As String
         Return System.IO.Path.GetDirectoryName( _
         System.Reflection.Assembly.GetExecutingAssembly().Location)
@@ -157,7 +154,6 @@ Public Class 連帯率
                 keta = rentai(heikin, renkai).ToString
                 kijyun = rentai(44, renkai).ToString
 
-                ' keta is 0 whenever kijyun is 0, so this check also keeps the division off zero.
                 If (keta = 0) Then
                     ritu = 0
                 Else
@@ -262,9 +258,6 @@ Public Class 連帯率
 
         For renkai = 0 To 42
             Dim heikinS As Integer
-            ' "/" on Integers gives a Double that is rounded to nearest when assigned, so this
-            ' decode works only while the low part stays under 50, and numbers go only to 43.
-            ' Example: 1507 / 100 = 15.07 → count 15, number 1507 - 1500 = 7.
             heikinS = soukai(renkai) / 100
 
             Dim heikinN As Integer
@@ -283,13 +276,9 @@ Public Class 連帯率
             While (syoukou < 43)
                 syoukou += 1
                 tankai = CInt(rentai(syoukou, heikinN).ToString)
-                ' Same packing with 1000. Partners 1–43 keep the fraction in the decode below
-                ' under 0.5, so it rounds down.
                 Dim syoukouSort As Integer = tankai * 1000 + syoukou
                 warai(syoukou - 1) = syoukouSort
             End While
-            ' Locals declared in a VB loop body without an initializer keep their value between
-            ' passes, so syoukou and yojikus must be set back to 0 here and below.
             syoukou = 0
 
             Array.Sort(warai)
@@ -359,8 +348,6 @@ Public Class 連帯率
             Dim kaisu As Integer
             ' Text that is no whole number, such as a lone "." or pasted words, counts as too many.
             If (Not Integer.TryParse(TextBox1.Text, kaisu) OrElse kaisu > saikou) Then
-                ' Setting Text raises TextChanged again, and the second pass sees saikou and
-                ' stops.
                 TextBox1.Text = saikou
             ElseIf (kaisu < 0) Then
                 TextBox1.Text = saikou

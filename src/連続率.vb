@@ -60,7 +60,6 @@ Public Class 連続率
     End Sub
 
     Private Sub touroku()
-        ' The data file is read as Shift-JIS (code page 932).
         Dim rn As New IO.StreamReader(lotod, System.Text.Encoding.GetEncoding(932))
         Dim r As Integer
         Dim a As Integer
