@@ -278,11 +278,11 @@ Partial Public Class Form1
             Dim VerCheck As Boolean = False
             While Standarddata.Peek() > -1
                 Dim LineString As String
-                Dim MyarryList() As String
+                Dim LineFields() As String
                 LineString = Standarddata.ReadLine
-                MyarryList = LineString.Split(",")
-                If MyarryList(0) = "LOTO WORKER" Then
-                    If MyarryList(1) = Verup Then
+                LineFields = LineString.Split(",")
+                If LineFields(0) = "LOTO WORKER" Then
+                    If LineFields(1) = Verup Then
                         '更新無し
                     Else
                         '更新あり
@@ -326,11 +326,11 @@ Partial Public Class Form1
             Dim VerCheck As Boolean = False
             While Standarddata.Peek() > -1
                 Dim LineString As String
-                Dim MyarryList() As String
+                Dim LineFields() As String
                 LineString = Standarddata.ReadLine
-                MyarryList = LineString.Split(",")
-                If MyarryList(0) = "LOTO WORKER" Then
-                    If MyarryList(1) = Verup Then
+                LineFields = LineString.Split(",")
+                If LineFields(0) = "LOTO WORKER" Then
+                    If LineFields(1) = Verup Then
                         MessageBox.Show("使用中のLOTO WORKERは最新版です", "Ver.確認")
                     Else
                         '更新あり
@@ -366,17 +366,17 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub PB()
-        Dim zai As Double = 1
+        Dim bairitu As Double = 1
         Dim g As Graphics
         Dim width As Integer
         ' PictureBox1にグラフを描くためのBitmapを作成する
         width = Me.Width
         If width < 800 Then
-            zai = 0.79
+            bairitu = 0.79
         ElseIf width < 1024 Then
-            zai = 1.0
+            bairitu = 1.0
         Else
-            zai = 1.28
+            bairitu = 1.28
         End If
         Dim bmp As New Bitmap(My.Resources.maru, PB1.Width, PB1.Height)
 
@@ -388,12 +388,12 @@ Partial Public Class Form1
 
         Dim p As New Pen(Color.FromArgb(255, Color.Black), 1)
 
-        g.DrawLine(p, New Point(106 * zai, 1), New Point(106 * zai, 180 * zai))
-        g.DrawLine(p, New Point(215 * zai, 1), New Point(215 * zai, 180 * zai))
-        g.DrawLine(p, New Point(325 * zai, 1), New Point(325 * zai, 180 * zai))
-        g.DrawLine(p, New Point(435 * zai, 1), New Point(435 * zai, 180 * zai))
-        g.DrawLine(p, New Point(545 * zai, 1), New Point(545 * zai, 180 * zai))
-        g.DrawLine(p, New Point(32 * zai, 188 * zai), New Point(562 * zai, 188 * zai))
+        g.DrawLine(p, New Point(106 * bairitu, 1), New Point(106 * bairitu, 180 * bairitu))
+        g.DrawLine(p, New Point(215 * bairitu, 1), New Point(215 * bairitu, 180 * bairitu))
+        g.DrawLine(p, New Point(325 * bairitu, 1), New Point(325 * bairitu, 180 * bairitu))
+        g.DrawLine(p, New Point(435 * bairitu, 1), New Point(435 * bairitu, 180 * bairitu))
+        g.DrawLine(p, New Point(545 * bairitu, 1), New Point(545 * bairitu, 180 * bairitu))
+        g.DrawLine(p, New Point(32 * bairitu, 188 * bairitu), New Point(562 * bairitu, 188 * bairitu))
 
         g.Dispose()
 

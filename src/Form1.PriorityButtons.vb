@@ -471,19 +471,19 @@ Partial Public Class Form1
     ''' from -5 to 5 in osme2(4, 1).
     ''' </summary>
     Private Sub syutyu()
-        Dim walk As Integer
+        Dim gyou As Integer
         Dim n As Integer
         Dim keizi As Integer
         Dim sumc As Double
-        While walk < 5
-            Dim walk2 As Integer = 0
-            While walk2 < 6
-                n = DGV1.Item(walk2, walk).Value.ToString
+        While gyou < 5
+            Dim retu As Integer = 0
+            While retu < 6
+                n = DGV1.Item(retu, gyou).Value.ToString
                 keizi = DGV22.Item(n - 1, 0).Value.ToString
                 sumc = sumc + keizi
-                walk2 += 1
+                retu += 1
             End While
-            walk += 1
+            gyou += 1
         End While
         ' The limit of ±150 equals ±5 per cell over 30 cells, which keeps the result inside the
         ' slider range. Inside the limit the average is rounded to even, so 75 / 30 = 2.5 gives 2

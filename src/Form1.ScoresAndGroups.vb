@@ -319,7 +319,7 @@ Partial Public Class Form1
         Dim nonpercentA, nonpercentB, nonpercentC, nonpercentD, nonpercentE As Double
         Dim nonJISU(4) As Integer
         Dim zennonsyutu(4, saikou - 1) As Integer
-        Dim uranai(4, 100) As Integer
+        Dim endedRuns(4, 100) As Integer
         ' Row 0 is skipped here and handled at the end. JISU counts the nonzero rows before the
         ' first "0". From that "0" on, nonJISU counts every "0".
         While Kako < DGV31.Rows.Count
@@ -363,50 +363,50 @@ Partial Public Class Form1
 
         Dim x As Integer = 0
         While x < saikou
-            ' uranai(g, n) counts runs of n nonzero rows that ended at a "0" row. An n of 0
+            ' endedRuns(g, n) counts runs of n nonzero rows that ended at a "0" row. An n of 0
             ' records a "0" directly after another "0".
             If x > 0 Then
                 If zennonsyutu(0, x) = 0 Then
-                    uranai(0, zennonsyutu(0, x - 1)) += 1
+                    endedRuns(0, zennonsyutu(0, x - 1)) += 1
                 End If
             End If
             x += 1
         End While
-        Dim xx As Integer = 0
-        While xx < saikou
-            If xx > 0 Then
-                If zennonsyutu(1, xx) = 0 Then
-                    uranai(1, zennonsyutu(1, xx - 1)) += 1
+        Dim x1 As Integer = 0
+        While x1 < saikou
+            If x1 > 0 Then
+                If zennonsyutu(1, x1) = 0 Then
+                    endedRuns(1, zennonsyutu(1, x1 - 1)) += 1
                 End If
             End If
-            xx += 1
+            x1 += 1
         End While
-        Dim xxx As Integer = 0
-        While xxx < saikou
-            If xxx > 0 Then
-                If zennonsyutu(2, xxx) = 0 Then
-                    uranai(2, zennonsyutu(2, xxx - 1)) += 1
+        Dim x2 As Integer = 0
+        While x2 < saikou
+            If x2 > 0 Then
+                If zennonsyutu(2, x2) = 0 Then
+                    endedRuns(2, zennonsyutu(2, x2 - 1)) += 1
                 End If
             End If
-            xxx += 1
+            x2 += 1
         End While
-        Dim xxxx As Integer = 0
-        While xxxx < saikou
-            If xxxx > 0 Then
-                If zennonsyutu(3, xxxx) = 0 Then
-                    uranai(3, zennonsyutu(3, xxxx - 1)) += 1
+        Dim x3 As Integer = 0
+        While x3 < saikou
+            If x3 > 0 Then
+                If zennonsyutu(3, x3) = 0 Then
+                    endedRuns(3, zennonsyutu(3, x3 - 1)) += 1
                 End If
             End If
-            xxxx += 1
+            x3 += 1
         End While
-        Dim xxxxx As Integer = 0
-        While xxxxx < saikou
-            If xxxxx > 0 Then
-                If zennonsyutu(4, xxxxx) = 0 Then
-                    uranai(4, zennonsyutu(4, xxxxx - 1)) += 1
+        Dim x4 As Integer = 0
+        While x4 < saikou
+            If x4 > 0 Then
+                If zennonsyutu(4, x4) = 0 Then
+                    endedRuns(4, zennonsyutu(4, x4 - 1)) += 1
                 End If
             End If
-            xxxxx += 1
+            x4 += 1
         End While
 
         Dim xc(4) As Integer
@@ -416,23 +416,23 @@ Partial Public Class Form1
         ' incremented first, so n = 0 is left out.
         While xc(0) < JISU(0) + 2
             xc(0) += 1
-            nonsum(0) += uranai(0, xc(0)) * xc(0)
+            nonsum(0) += endedRuns(0, xc(0)) * xc(0)
         End While
         While xc(1) < JISU(1) + 2
             xc(1) += 1
-            nonsum(1) += uranai(1, xc(1)) * xc(1)
+            nonsum(1) += endedRuns(1, xc(1)) * xc(1)
         End While
         While xc(2) < JISU(2) + 2
             xc(2) += 1
-            nonsum(2) += uranai(2, xc(2)) * xc(2)
+            nonsum(2) += endedRuns(2, xc(2)) * xc(2)
         End While
         While xc(3) < JISU(3) + 2
             xc(3) += 1
-            nonsum(3) += uranai(3, xc(3)) * xc(3)
+            nonsum(3) += endedRuns(3, xc(3)) * xc(3)
         End While
         While xc(4) < JISU(4) + 2
             xc(4) += 1
-            nonsum(4) += uranai(4, xc(4)) * xc(4)
+            nonsum(4) += endedRuns(4, xc(4)) * xc(4)
         End While
 
         nonpercentA = (saikou - nonJISU(0) - nonsum(0)) / saikou

@@ -37,11 +37,11 @@ Partial Public Class チェックツール
         Dim tg As Integer
 
         Dim r As IO.StreamReader = New IO.StreamReader(suujikekka, System.Text.Encoding.GetEncoding(65001))
-        Dim uh As String
+        Dim winningLine As String
 
         Do Until r.Peek() <= -1
             Dim word As String = r.ReadLine()
-            If idx = tg Then uh = word
+            If idx = tg Then winningLine = word
             ar(tg) = word
             tg = tg + 1
         Loop
@@ -54,7 +54,7 @@ Partial Public Class チェックツール
 
         Dim oa As Integer
 
-        oa = System.Array.IndexOf(ar, uh)
+        oa = System.Array.IndexOf(ar, winningLine)
         MessageBox.Show((oa + 1).ToString() & "位", "1等順位結果", MessageBoxButtons.OK)
     End Sub
 End Class

@@ -209,8 +209,8 @@ Partial Public Class チェックツール
             Dim bs As String = Path.Combine(Path.GetDirectoryName(SFD1.FileName), System.IO.Path.GetFileNameWithoutExtension(SFD1.FileName))
             ' _1 gets every pairwise comparison plus a summary per draw. _2 gets only the one-line
             ' summary per draw.
-            Dim swwx As New StreamWriter(bs & "_1" & ".txt", False, System.Text.Encoding.GetEncoding(65001))
-            Dim swxw As New StreamWriter(bs & "_2" & ".txt", False, System.Text.Encoding.GetEncoding(65001))
+            Dim sw1 As New StreamWriter(bs & "_1" & ".txt", False, System.Text.Encoding.GetEncoding(65001))
+            Dim sw2 As New StreamWriter(bs & "_2" & ".txt", False, System.Text.Encoding.GetEncoding(65001))
 
             Dim i As Integer
             Dim num(5), step1 As Integer
@@ -235,7 +235,7 @@ Partial Public Class チェックツール
                 ' 0001. Only later rows (je > i) are compared, so the last row's summary is all
                 ' zeros.
                 Dim xy As New System.Text.StringBuilder("第" & (Form1.DGV1.Rows.Count - i).ToString("0000") & "回類似抽選")
-                swwx.WriteLine(xy.ToString)
+                sw1.WriteLine(xy.ToString)
 
 
                 Do While je < Form1.DGV1.Rows.Count
@@ -271,19 +271,19 @@ Partial Public Class チェックツール
                     stx(step1) = stx(step1) + 1
                     ' When no numbers are shared, str is empty and the line ends in a bare comma,
                     ' e.g. "0042,".
-                    swwx.WriteLine((Form1.DGV1.Rows.Count - je).ToString("0000") & "," & str)
+                    sw1.WriteLine((Form1.DGV1.Rows.Count - je).ToString("0000") & "," & str)
                     je = je + 1
                 Loop
 
 
-                swwx.WriteLine("----類似結果(" & stx(0).ToString & "," & stx(1).ToString & "," & stx(2).ToString & "," & stx(3).ToString _
+                sw1.WriteLine("----類似結果(" & stx(0).ToString & "," & stx(1).ToString & "," & stx(2).ToString & "," & stx(3).ToString _
                              & "," & stx(4).ToString & "," & stx(5).ToString & "," & stx(6).ToString & ")----")
-                swxw.WriteLine("第" & (Form1.DGV1.Rows.Count - i).ToString("0000") & "回類似抽選" & "----類似結果(" & stx(0).ToString & "," & stx(1).ToString _
+                sw2.WriteLine("第" & (Form1.DGV1.Rows.Count - i).ToString("0000") & "回類似抽選" & "----類似結果(" & stx(0).ToString & "," & stx(1).ToString _
                                 & "," & stx(2).ToString & "," & stx(3).ToString & "," & stx(4).ToString & "," & stx(5).ToString & "," & stx(6).ToString & ")----")
             Next
 
-            swwx.Close()
-            swxw.Close()
+            sw1.Close()
+            sw2.Close()
 
         End If
     End Sub

@@ -1309,9 +1309,9 @@ Public Class 予想計算
                     ' A lone value is padded with "0", so P2 always has two entries.
                     Dim P2() As String = settei(2).Split(",")
                     If P2.Length = 1 Then
-                        Dim paa As String = P2(0)
+                        Dim firstValue As String = P2(0)
                         ReDim P2(1)
-                        P2(0) = paa
+                        P2(0) = firstValue
                         P2(1) = "0"
                     End If
                     Dim youto As String = settei(1) & "\" & (Form1.saikou + 1).ToString & "_" & (Form1.title + 1).ToString & ".txt"
@@ -1421,8 +1421,7 @@ Public Class 予想計算
             SFD.FileName = Form1.saikou.ToString & "回_確率"
             Dim df As System.Windows.Forms.DialogResult = SFD.ShowDialog()
             If df = Windows.Forms.DialogResult.OK Then
-                Dim tmp_txt As String = SFD.FileName
-                Dim sw As New StreamWriter(tmp_txt, False, System.Text.Encoding.GetEncoding(65001))
+                Dim sw As New StreamWriter(SFD.FileName, False, System.Text.Encoding.GetEncoding(65001))
                 Dim yoso(4) As String
                 For i As Integer = 0 To 42
                     If i = 0 Then

@@ -129,21 +129,21 @@ Public Class 周期
             Dim ndx As Integer = syuu(ij) - xz * 10000
 
 
-            Dim qqq, ezd As Integer
+            Dim ndx2, xz2 As Integer
 
             If ij > 0 Then
-                ezd = CInt(syuu(ij - 1) / 10000)
-                qqq = syuu(ij - 1) - ezd * 10000
+                xz2 = CInt(syuu(ij - 1) / 10000)
+                ndx2 = syuu(ij - 1) - xz2 * 10000
 
                 ' On the same number, saidai takes the gap between two draws; on a new number, it
                 ' takes the gap from the previous number's last draw to max.
-                If xz = ezd Then
-                    If saidai < ndx - qqq Then
-                        saidai = ndx - qqq
+                If xz = xz2 Then
+                    If saidai < ndx - ndx2 Then
+                        saidai = ndx - ndx2
                     End If
                 Else
-                    If saidai < max - qqq Then
-                        saidai = max - qqq
+                    If saidai < max - ndx2 Then
+                        saidai = max - ndx2
                     End If
                 End If
             End If

@@ -173,7 +173,7 @@ Public Class 次出率
             col.HeaderText = "本数字 " + column.ToString()
             DGV1.Columns.Add(col)
         Next
-        Dim v1, v2, row, zenkai, massyou As Integer
+        Dim v1, v2, row, zenkai, bangou As Integer
         Dim column1 As Integer = 0
         While (row < 43)
             DGV1.Rows.Add()
@@ -201,13 +201,13 @@ Public Class 次出率
             End While
             column1 = 0
         End While
-        massyou = 0
-        While (massyou < 43)
-            massyou = massyou + 1
-            Dim sb As New StringBuilder(massyou.ToString() & " (" & hyou(44, massyou).ToString() & "回)")
-            Dim sb2 As New StringBuilder(massyou.ToString() & " (" & hyou(44, massyou).ToString() & "回)")
-            DGV1.Rows(massyou - 1).HeaderCell.Value = sb.ToString
-            DGV1.Columns(massyou - 1).HeaderCell.Value = sb2.ToString
+        bangou = 0
+        While (bangou < 43)
+            bangou = bangou + 1
+            Dim sb As New StringBuilder(bangou.ToString() & " (" & hyou(44, bangou).ToString() & "回)")
+            Dim sb2 As New StringBuilder(bangou.ToString() & " (" & hyou(44, bangou).ToString() & "回)")
+            DGV1.Rows(bangou - 1).HeaderCell.Value = sb.ToString
+            DGV1.Columns(bangou - 1).HeaderCell.Value = sb2.ToString
         End While
     End Sub
     Private Sub jun()
@@ -330,16 +330,16 @@ Public Class 次出率
             DGV1.Rows(row - 1).HeaderCell.Value = eqab.ToString
             column1 = 0
         End While
-        Dim massyou As Integer = 0
-        While (massyou < 43)
-            massyou = massyou + 1
-            Dim eqc As String = "次出第 " & massyou.ToString() & " 位"
+        Dim bangou As Integer = 0
+        While (bangou < 43)
+            bangou = bangou + 1
+            Dim eqc As String = "次出第 " & bangou.ToString() & " 位"
             ' The empty branch keeps the "次出第" label for the first column only.
-            If massyou = 1 Then
+            If bangou = 1 Then
             Else
-                eqc = "第 " & massyou.ToString() & " 位"
+                eqc = "第 " & bangou.ToString() & " 位"
             End If
-            DGV1.Columns(massyou - 1).HeaderCell.Value = eqc.ToString
+            DGV1.Columns(bangou - 1).HeaderCell.Value = eqc.ToString
         End While
     End Sub
     Private Sub juni()

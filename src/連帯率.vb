@@ -271,26 +271,26 @@ Public Class 連帯率
             Dim syoukou As Integer
             Dim syoukou2 As Integer
             Dim tankai As Integer
-            Dim warai(42) As Integer
+            Dim sortedPartners(42) As Integer
             syoukou2 = CInt(rentai(44, heikinN).ToString)
             While (syoukou < 43)
                 syoukou += 1
                 tankai = CInt(rentai(syoukou, heikinN).ToString)
                 Dim syoukouSort As Integer = tankai * 1000 + syoukou
-                warai(syoukou - 1) = syoukouSort
+                sortedPartners(syoukou - 1) = syoukouSort
             End While
             syoukou = 0
 
-            Array.Sort(warai)
-            Array.Reverse(warai)
+            Array.Sort(sortedPartners)
+            Array.Reverse(sortedPartners)
 
             ' All 43 entries are ranked, but only the first 42 fill the 42 rank columns. The
             ' lowest entry is not shown.
             While (yojikus < 42)
-                keta = warai(yojikus) / 1000
-                Dim syousyou As Integer
+                keta = sortedPartners(yojikus) / 1000
+                Dim partnerNo As Integer
 
-                syousyou = warai(yojikus) - keta * 1000
+                partnerNo = sortedPartners(yojikus) - keta * 1000
                 yojikus += 1
                 If (keta = 0) Then
                     ritu = 0
@@ -301,7 +301,7 @@ Public Class 連帯率
 
                 End If
 
-                DGV1.Item(yojikus - 1, renkai).Value = (syousyou.ToString + "(" + keta.ToString + "回" + ritu.ToString + "%)")
+                DGV1.Item(yojikus - 1, renkai).Value = (partnerNo.ToString + "(" + keta.ToString + "回" + ritu.ToString + "%)")
             End While
 
             ' Row header: the number and its rank by times drawn.

@@ -35,17 +35,17 @@ Public Class 連続率
         Me.TopMost = True
         '平均連続率
         Dim rr As Integer = 0
-        Dim temp As String
+        Dim cellText As String
         For i As Integer = 0 To 42
             ' Cells are read as count回(pct%), and the percent is the text between "(" and "%". The
             ' grid must be filled first, which is why jun runs above.
-            temp = If(DGV1.Rows.Count > 1, DGV1.Item(i, 1).Value.ToString, "－")
+            cellText = If(DGV1.Rows.Count > 1, DGV1.Item(i, 1).Value.ToString, "－")
             ' "－" (no such run in the range, or no run at all: no row 1) counts as 0%, as
             ' saikako32 reads these cells.
-            If temp.Length > 1 Then
-                Dim bbb() As String = temp.Split("(")
-                Dim ccc() As String = bbb(1).Split("%")
-                rr = rr + CDbl(ccc(0))
+            If cellText.Length > 1 Then
+                Dim afterParen() As String = cellText.Split("(")
+                Dim percentPart() As String = afterParen(1).Split("%")
+                rr = rr + CDbl(percentPart(0))
             End If
         Next
         ' rr is a sum of whole percents. With rr = 430, this stores 10, and rr / 4300 = 0.1 shows
