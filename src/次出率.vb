@@ -66,7 +66,7 @@ Public Class 次出率
                 loto1 = sr.ReadLine()
             End If
             Dim data As String = loto1
-            Dim spd As String() = data.Split(CType(",", Char))
+            Dim spd As String() = data.Split(","c)
             ' Field 0 of each line is not read. Fields 1 to 6 are the six numbers, and each must
             ' be 1 to 43 to index hyou.
             loto(0, aa) = CInt(spd(1))
@@ -327,7 +327,7 @@ Public Class 次出率
                 DGV1(column1 - 1, row - 1).Value = hantei3.ToString() & vbCrLf & " (" & hantei2.ToString() & "回" & zenkai.ToString() & "%)"
             End While
             eqab = hanteika.ToString() & " (" & row.ToString() & "位)"
-            DGV1.Rows(row - 1).HeaderCell.Value = eqab.ToString
+            DGV1.Rows(row - 1).HeaderCell.Value = eqab
             column1 = 0
         End While
         Dim bangou As Integer = 0
@@ -339,7 +339,7 @@ Public Class 次出率
             Else
                 eqc = "第 " & bangou.ToString() & " 位"
             End If
-            DGV1.Columns(bangou - 1).HeaderCell.Value = eqc.ToString
+            DGV1.Columns(bangou - 1).HeaderCell.Value = eqc
         End While
     End Sub
     Private Sub juni()

@@ -306,7 +306,7 @@ Public Class 連帯率
 
             ' Row header: the number and its rank by times drawn.
             Dim hyou As String = heikinN.ToString + "(" + (renkai + 1).ToString + "位)"
-            DGV1.Rows(renkai).HeaderCell.Value = (hyou.ToString())
+            DGV1.Rows(renkai).HeaderCell.Value = hyou
             yojikus = 0
 
         Next
