@@ -386,7 +386,7 @@ Partial Public Class Form1
         g.FillRectangle(Brushes.WhiteSmoke, 0, 0, PB1.Width, PB1.Height)
 
 
-        Dim p As New Pen(Color.FromArgb(255, Color.Black), 1)
+        Dim p As New Pen(Color.Black, 1)
 
         g.DrawLine(p, New Point(106 * bairitu, 1), New Point(106 * bairitu, 180 * bairitu))
         g.DrawLine(p, New Point(215 * bairitu, 1), New Point(215 * bairitu, 180 * bairitu))

@@ -1273,8 +1273,8 @@ Public Class 予想計算
             sort()
             hyouji()
         Else
-            Label1.Text = "予想計算出力エラー" & Chr(13) & Chr(10) & Chr(13) & Chr(10) _
-                          & "削除設定等が多く出力されませんでした。" & Chr(13) & Chr(10) _
+            Label1.Text = "予想計算出力エラー" & vbCrLf & vbCrLf _
+                          & "削除設定等が多く出力されませんでした。" & vbCrLf _
                           & "設定を軽減し、計算を行ってください。"
             Button1.Visible = False
             Button2.Visible = False
@@ -1407,8 +1407,8 @@ Public Class 予想計算
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Runs on the UI thread while the worker raises YNO, so the count shown is a snapshot.
         tise = tise + 1
-        Dim hendou As New StringBuilder(" " & Chr(13) & Chr(10) & Chr(13) & Chr(10) & "組合せ登録数" & Chr(13) & Chr(10) _
-                            & Chr(13) & Chr(10) & YNO.ToString)
+        Dim hendou As New StringBuilder(" " & vbCrLf & vbCrLf & "組合せ登録数" & vbCrLf _
+                            & vbCrLf & YNO.ToString)
         Dim hendou2 As New StringBuilder("経過時間 " & tise.ToString & "秒")
         Label3.Text = hendou.ToString
         Label4.Text = hendou2.ToString
@@ -1425,21 +1425,21 @@ Public Class 予想計算
                 Dim yoso(4) As String
                 For i As Integer = 0 To 42
                     If i = 0 Then
-                        yoso(0) = "-----連続率-----" & Chr(13) & Chr(10) & sv(i, 0).ToString
-                        yoso(1) = "-----次出率-----" & Chr(13) & Chr(10) & sv(i, 1).ToString
-                        yoso(2) = "-----周期率-----" & Chr(13) & Chr(10) & sv(i, 2).ToString
-                        yoso(3) = "-----集中度-----" & Chr(13) & Chr(10) & sv(i, 3).ToString
-                        yoso(4) = "-----出力度-----" & Chr(13) & Chr(10) & sv(i, 4).ToString
+                        yoso(0) = "-----連続率-----" & vbCrLf & sv(i, 0).ToString
+                        yoso(1) = "-----次出率-----" & vbCrLf & sv(i, 1).ToString
+                        yoso(2) = "-----周期率-----" & vbCrLf & sv(i, 2).ToString
+                        yoso(3) = "-----集中度-----" & vbCrLf & sv(i, 3).ToString
+                        yoso(4) = "-----出力度-----" & vbCrLf & sv(i, 4).ToString
                     Else
-                        yoso(0) = yoso(0) & Chr(13) & Chr(10) & sv(i, 0).ToString
-                        yoso(1) = yoso(1) & Chr(13) & Chr(10) & sv(i, 1).ToString
-                        yoso(2) = yoso(2) & Chr(13) & Chr(10) & sv(i, 2).ToString
-                        yoso(3) = yoso(3) & Chr(13) & Chr(10) & sv(i, 3).ToString
-                        yoso(4) = yoso(4) & Chr(13) & Chr(10) & sv(i, 4).ToString
+                        yoso(0) = yoso(0) & vbCrLf & sv(i, 0).ToString
+                        yoso(1) = yoso(1) & vbCrLf & sv(i, 1).ToString
+                        yoso(2) = yoso(2) & vbCrLf & sv(i, 2).ToString
+                        yoso(3) = yoso(3) & vbCrLf & sv(i, 3).ToString
+                        yoso(4) = yoso(4) & vbCrLf & sv(i, 4).ToString
                     End If
                 Next
-                sw.Write(yoso(0) & Chr(13) & Chr(10) & yoso(1) & Chr(13) & Chr(10) & yoso(2) & Chr(13) & Chr(10) _
-                & yoso(3) & Chr(13) & Chr(10) & yoso(4))
+                sw.Write(yoso(0) & vbCrLf & yoso(1) & vbCrLf & yoso(2) & vbCrLf _
+                & yoso(3) & vbCrLf & yoso(4))
                 sw.Close()
             End If
         End If
