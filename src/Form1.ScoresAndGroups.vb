@@ -197,7 +197,7 @@ Partial Public Class Form1
                             Case Else
                                 ' Only the first character is parsed, so the text must start with
                                 ' a digit. bunsi then picks the DGV21 row read below, bunsi + 1.
-                                bunsi = percent.Substring(0, 1).ToString
+                                bunsi = percent.Substring(0, 1)
                         End Select
                         Dim perValue As Integer = 0
                         If DGV21.Rows.Count > bunsi + 1 Then

@@ -197,7 +197,7 @@ Public Class 予想計算
                                 Else
                                     ' Only the first character is read, so the count in DGV21 is
                                     ' taken as a single digit. 非連続 counts as 1.
-                                    no = rennzokusuu.Substring(0, 1).ToString
+                                    no = rennzokusuu.Substring(0, 1)
                                 End If
                                 Dim p As Integer = 0
                                 ' p is the percentage between "(" and "%" in row no + 1, so a cell

@@ -181,8 +181,8 @@ Public Class 次出率
             While (column1 < 43)
                 column1 = column1 + 1
                 ' The grid row is the earlier number and the grid column is the later number.
-                v1 = CInt(hyou(column1, row).ToString())
-                v2 = CInt(hyou(44, row).ToString())
+                v1 = hyou(column1, row)
+                v2 = hyou(44, row)
                 If v1 = 0 Then
                     zenkai = 0
                 Else
@@ -279,7 +279,7 @@ Public Class 次出率
         While (row < 43)
             row = row + 1
             Dim v1, v2 As Integer
-            v1 = CInt(hyou(44, row).ToString())
+            v1 = hyou(44, row)
             ' This packs the count and the number into one key. Example: number 7 seen 12 times
             ' gives 1207. After Sort and Reverse, rows run from highest count down, and equal
             ' counts put the higher number first.
@@ -301,10 +301,10 @@ Public Class 次出率
             row = row + 1
             Dim seta(42) As Integer
             Dim v1, v2 As Integer
-            v1 = CInt(hyou(44, hanteika).ToString())
+            v1 = hyou(44, hanteika)
             While (column < 43)
                 column = column + 1
-                v2 = CInt(hyou(column, hanteika).ToString())
+                v2 = hyou(column, hanteika)
                 ' Same packing with a factor of 1000. Example: 12 following 3 times gives 3012,
                 ' which splits back into 3 and 12.
                 seta(column - 1) = (v2) * 1000 + column

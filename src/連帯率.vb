@@ -185,8 +185,8 @@ Public Class 連帯率
         For hajime = 0 To 42
             Dim haba As New System.Text.StringBuilder((hajime + 1).ToString + "(" + rentai(44, hajime + 1).ToString + "回" + ")")
             Dim renkei As New System.Text.StringBuilder((hajime + 1).ToString + "(" + rentai(44, hajime + 1).ToString + "回" + ")")
-            DGV1.Rows(hajime).HeaderCell.Value = (haba.ToString())
-            DGV1.Columns(hajime).HeaderCell.Value = (renkei.ToString())
+            DGV1.Rows(hajime).HeaderCell.Value = haba.ToString
+            DGV1.Columns(hajime).HeaderCell.Value = renkei.ToString
         Next
     End Sub
 
@@ -247,7 +247,7 @@ Public Class 連帯率
         '単回数呼び出し
         Dim soukai(42) As Integer
         For heikin = 1 To 43
-            Dim soukaiO As Integer = CInt(rentai(44, heikin).ToString)
+            Dim soukaiO As Integer = rentai(44, heikin)
             ' Packs count and number into one key, so one descending sort ranks numbers by times
             ' drawn, with the higher number first on ties. The number must stay below 100.
             Dim soukaiSort As Integer = soukaiO * 100 + heikin
@@ -272,10 +272,10 @@ Public Class 連帯率
             Dim syoukou2 As Integer
             Dim tankai As Integer
             Dim sortedPartners(42) As Integer
-            syoukou2 = CInt(rentai(44, heikinN).ToString)
+            syoukou2 = rentai(44, heikinN)
             While (syoukou < 43)
                 syoukou += 1
-                tankai = CInt(rentai(syoukou, heikinN).ToString)
+                tankai = rentai(syoukou, heikinN)
                 Dim syoukouSort As Integer = tankai * 1000 + syoukou
                 sortedPartners(syoukou - 1) = syoukouSort
             End While
@@ -318,7 +318,7 @@ Public Class 連帯率
                 renkaiS.Clear()
                 renkaiS.Append("第 " + (hajime + 1).ToString + " 位")
             End If
-            DGV1.Columns(hajime).HeaderCell.Value = (renkaiS.ToString())
+            DGV1.Columns(hajime).HeaderCell.Value = renkaiS.ToString
         Next
     End Sub
 
