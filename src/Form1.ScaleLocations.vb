@@ -15,11 +15,8 @@ Partial Public Class Form1
     ''' same base points.
     ''' </summary>
     Private Sub Lochng()
-        ' fx and fy are always set to the same value, so horizontal and vertical positions scale
-        ' together and the layout keeps its proportions.
         Dim fx, fy As Double
-        ' Me.Width is the outer width of the window, border included, not the client area. The
-        ' largest layout that fits the width is taken.
+        ' The largest layout that fits the width is taken.
         Select Case Me.Width
             ' Below 800 (the 640 window), positions shrink to 79 percent. For example, a base point
             ' of (100, 200) becomes (79, 158).
@@ -62,8 +59,6 @@ Partial Public Class Form1
         ' Button1 uses index 22, and Button11 uses index 24 on the next line, so entry 23 of lp is
         ' not read by this method.
         Me.Button1.Location = New System.Drawing.Point(lp(22).X * fx, lp(22).Y * fy)
-        ' Like every other line, this one depends on entry 24 existing in lp. The gap before it
-        ' means the index is not simply the line's position in the list.
         Me.Button11.Location = New System.Drawing.Point(lp(24).X * fx, lp(24).Y * fy)
         Me.Button13.Location = New System.Drawing.Point(lp(25).X * fx, lp(25).Y * fy)
         Me.Button14.Location = New System.Drawing.Point(lp(26).X * fx, lp(26).Y * fy)
@@ -79,9 +74,6 @@ Partial Public Class Form1
         ' here either. Every index from here to the end is three more than a count of the lines
         ' above would suggest.
         Me.CB1.Location = New System.Drawing.Point(lp(37).X * fx, lp(37).Y * fy)
-        ' CheckBox1 to CheckBox48 follow the same text ordering as the buttons, so CheckBox10
-        ' through CheckBox19 sit between CheckBox1 and CheckBox2 in both the line order and the
-        ' index order.
         Me.CheckBox1.Location = New System.Drawing.Point(lp(38).X * fx, lp(38).Y * fy)
         Me.CheckBox10.Location = New System.Drawing.Point(lp(39).X * fx, lp(39).Y * fy)
         Me.CheckBox11.Location = New System.Drawing.Point(lp(40).X * fx, lp(40).Y * fy)
@@ -151,8 +143,6 @@ Partial Public Class Form1
         Me.ComboBox7.Location = New System.Drawing.Point(lp(104).X * fx, lp(104).Y * fy)
         Me.ComboBox8.Location = New System.Drawing.Point(lp(105).X * fx, lp(105).Y * fy)
         Me.ComboBox9.Location = New System.Drawing.Point(lp(106).X * fx, lp(106).Y * fy)
-        ' The DGV entries also follow text ordering, so DGV21 to DGV23 come before DGV3, and DGV51
-        ' comes after DGV4.
         Me.DGV1.Location = New System.Drawing.Point(lp(107).X * fx, lp(107).Y * fy)
         Me.DGV2.Location = New System.Drawing.Point(lp(108).X * fx, lp(108).Y * fy)
         Me.DGV21.Location = New System.Drawing.Point(lp(109).X * fx, lp(109).Y * fy)
@@ -183,8 +173,6 @@ Partial Public Class Form1
         Me.GroupBox7.Location = New System.Drawing.Point(lp(134).X * fx, lp(134).Y * fy)
         Me.GroupBox8.Location = New System.Drawing.Point(lp(135).X * fx, lp(135).Y * fy)
         Me.GroupBox9.Location = New System.Drawing.Point(lp(136).X * fx, lp(136).Y * fy)
-        ' The Labe entries sort before the Label entries as text, so they take indices 137 to 142
-        ' ahead of Label01 and Label1.
         Me.Labe1.Location = New System.Drawing.Point(lp(137).X * fx, lp(137).Y * fy)
         Me.Labe2.Location = New System.Drawing.Point(lp(138).X * fx, lp(138).Y * fy)
         Me.Labe50.Location = New System.Drawing.Point(lp(139).X * fx, lp(139).Y * fy)
@@ -253,8 +241,6 @@ Partial Public Class Form1
         Me.Label62.Location = New System.Drawing.Point(lp(202).X * fx, lp(202).Y * fy)
         Me.Label63.Location = New System.Drawing.Point(lp(203).X * fx, lp(203).Y * fy)
         Me.Label64.Location = New System.Drawing.Point(lp(204).X * fx, lp(204).Y * fy)
-        ' Label66 follows Label64 directly at the next index, 205. Index 205 belongs to Label66,
-        ' and Label65 is assigned near the end of the method at index 325.
         Me.Label66.Location = New System.Drawing.Point(lp(205).X * fx, lp(205).Y * fy)
         Me.Label67.Location = New System.Drawing.Point(lp(206).X * fx, lp(206).Y * fy)
         Me.Label68.Location = New System.Drawing.Point(lp(207).X * fx, lp(207).Y * fy)
@@ -293,8 +279,6 @@ Partial Public Class Form1
         Me.Panel6.Location = New System.Drawing.Point(lp(240).X * fx, lp(240).Y * fy)
         Me.PB1.Location = New System.Drawing.Point(lp(241).X * fx, lp(241).Y * fy)
         Me.TextBox1.Location = New System.Drawing.Point(lp(242).X * fx, lp(242).Y * fy)
-        ' TL1 to TL92 follow the same text ordering, so the two-digit names come right after their
-        ' one-digit prefix.
         Me.TL1.Location = New System.Drawing.Point(lp(243).X * fx, lp(243).Y * fy)
         Me.TL11.Location = New System.Drawing.Point(lp(244).X * fx, lp(244).Y * fy)
         Me.TL12.Location = New System.Drawing.Point(lp(245).X * fx, lp(245).Y * fy)
@@ -319,8 +303,6 @@ Partial Public Class Form1
         Me.TL9.Location = New System.Drawing.Point(lp(264).X * fx, lp(264).Y * fy)
         Me.TL91.Location = New System.Drawing.Point(lp(265).X * fx, lp(265).Y * fy)
         Me.TL92.Location = New System.Drawing.Point(lp(266).X * fx, lp(266).Y * fy)
-        ' TrackBar1 to TrackBar48 again use text order. TrackBar10 through TrackBar19 come right
-        ' after TrackBar1, and TrackBar9 closes the run at index 314.
         Me.TrackBar1.Location = New System.Drawing.Point(lp(267).X * fx, lp(267).Y * fy)
         Me.TrackBar10.Location = New System.Drawing.Point(lp(268).X * fx, lp(268).Y * fy)
         Me.TrackBar11.Location = New System.Drawing.Point(lp(269).X * fx, lp(269).Y * fy)

@@ -17,8 +17,6 @@ Partial Public Class Form1
     ' sizes, and 1024 or wider enlarges.
     Select Case Me.Width
         Case Is < 800
-            ' W and H are always set to the same value in every branch, so each control keeps its
-            ' stored proportions apart from rounding.
             W = 0.79
             H = 0.79
 
