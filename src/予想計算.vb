@@ -581,7 +581,7 @@ Public Class 予想計算
             Dim yobi() As String = list1(0).Split(",")
             ' The best entry supplies the next anchor, yobimae, and its score enters the final
             ' product.
-            Dim yobino1 As Integer = yobi(0)
+            Dim yobino1 As Double = yobi(0)
             Dim yobimae As Integer = yobi(1)
 
             Dim list2() As String = New String(5) {}
@@ -597,7 +597,7 @@ Public Class 予想計算
                         ' multiplying, so a rate below 0.5% turns the entry's product into 0.
                         Dim kakuritu1 As Integer = (rentaihyou(no2, listmae1) / zensyutu(listmae1, 1)) * 100
                         Dim kakuritu2 As Integer = (rentaihyou(no2, yobimae) / zensyutu(yobimae, 1)) * 100
-                        Dim gouka As Double = (tensuu * kakuritu1 * kakuritu2)
+                        Dim gouka As Double = (CDbl(tensuu) * kakuritu1 * kakuritu2)
                         list2(i1) = gouka.ToString("0000000") & "," & no2.ToString("00")
                         Exit Select
                 End Select
@@ -605,7 +605,7 @@ Public Class 予想計算
             Array.Sort(list2)
             Array.Reverse(list2)
             Dim yobi2() As String = list2(0).Split(",")
-            Dim yobino2 As Integer = yobi2(0)
+            Dim yobino2 As Double = yobi2(0)
             Dim yobimae2 As Integer = yobi2(1)
 
             Dim list3() As String = New String(5) {}
@@ -620,7 +620,7 @@ Public Class 予想計算
                         Dim kakuritu1 As Integer = (rentaihyou(no2, listmae1) / zensyutu(listmae1, 1)) * 100
                         Dim kakuritu2 As Integer = (rentaihyou(no2, yobimae) / zensyutu(yobimae, 1)) * 100
                         Dim kakuritu3 As Integer = (rentaihyou(no2, yobimae2) / zensyutu(yobimae2, 1)) * 100
-                        Dim gouka As Double = (tensuu * kakuritu1 * kakuritu2 * kakuritu3)
+                        Dim gouka As Double = (CDbl(tensuu) * kakuritu1 * kakuritu2 * kakuritu3)
                         list3(i1) = gouka.ToString("0000000") & "," & no2.ToString("00")
                         Exit Select
                 End Select
@@ -628,7 +628,7 @@ Public Class 予想計算
             Array.Sort(list3)
             Array.Reverse(list3)
             Dim yobi3() As String = list3(0).Split(",")
-            Dim yobino3 As Integer = yobi3(0)
+            Dim yobino3 As Double = yobi3(0)
             Dim yobimae3 As Integer = yobi3(1)
 
             Dim list4() As String = New String(5) {}
@@ -644,7 +644,7 @@ Public Class 予想計算
                         Dim kakuritu2 As Integer = (rentaihyou(no2, yobimae) / zensyutu(yobimae, 1)) * 100
                         Dim kakuritu3 As Integer = (rentaihyou(no2, yobimae2) / zensyutu(yobimae2, 1)) * 100
                         Dim kakuritu4 As Integer = (rentaihyou(no2, yobimae3) / zensyutu(yobimae3, 1)) * 100
-                        Dim gouka As Double = (tensuu * kakuritu1 * kakuritu2 * kakuritu3 * kakuritu4)
+                        Dim gouka As Double = (CDbl(tensuu) * kakuritu1 * kakuritu2 * kakuritu3 * kakuritu4)
                         list4(i1) = gouka.ToString("0000000") & "," & no2.ToString("00")
                         Exit Select
                 End Select
@@ -652,7 +652,7 @@ Public Class 予想計算
             Array.Sort(list4)
             Array.Reverse(list4)
             Dim yobi4() As String = list4(0).Split(",")
-            Dim yobino4 As Integer = yobi4(0)
+            Dim yobino4 As Double = yobi4(0)
             Dim yobimae4 As Integer = yobi4(1)
 
             Dim list5() As String = New String(5) {}
@@ -669,7 +669,7 @@ Public Class 予想計算
                         Dim kakuritu3 As Integer = (rentaihyou(no2, yobimae2) / zensyutu(yobimae2, 1)) * 100
                         Dim kakuritu4 As Integer = (rentaihyou(no2, yobimae3) / zensyutu(yobimae3, 1)) * 100
                         Dim kakuritu5 As Integer = (rentaihyou(no2, yobimae4) / zensyutu(yobimae4, 1)) * 100
-                        Dim gouka As Double = (tensuu * kakuritu1 * kakuritu2 * kakuritu3 * kakuritu4 * kakuritu5)
+                        Dim gouka As Double = (CDbl(tensuu) * kakuritu1 * kakuritu2 * kakuritu3 * kakuritu4 * kakuritu5)
                         list5(i1) = gouka.ToString("0000000") & "," & no2.ToString("00")
                         Exit Select
                 End Select
@@ -677,7 +677,7 @@ Public Class 予想計算
             Array.Sort(list5)
             Array.Reverse(list5)
             Dim yobi5() As String = list5(0).Split(",")
-            Dim yobino5 As Integer = yobi5(0)
+            Dim yobino5 As Double = yobi5(0)
             Dim yobimae5 As Integer = yobi5(1)
 
             Dim hyouka As New StringBuilder(honnsuu(0).ToString("00") & "," & honnsuu(1).ToString("00") _
@@ -685,8 +685,8 @@ Public Class 予想計算
                                                 & "," & honnsuu(4).ToString("00") & "," & honnsuu(5).ToString("00"))
             Dim osusume As Integer = osus(honnsuu(0) - 1) * osus(honnsuu(1) - 1) * osus(honnsuu(2) - 1) * osus(honnsuu(3) - 1) * osus(honnsuu(4) - 1) * osus(honnsuu(5) - 1)
             ' Divides after each step (10, 100, up to 100000) to keep the product of the anchor
-            ' scores in range. From the first division on, the arithmetic is Double. osusume is
-            ' added on top.
+            ' scores in range. The anchor scores are read back as Double, so the products keep
+            ' their size. osusume is added on top.
             Dim gou As Double = (listmae2 * yobino1) / 10 * yobino2 / 100 * yobino3 / 1000 * yobino4 / 10000 * yobino5 / 100000 + osusume
 
             ' Both files are appended one line per combination. Line k of junni.dat is the

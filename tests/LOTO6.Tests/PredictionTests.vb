@@ -37,6 +37,10 @@ Public Class PredictionTests
                    f.Button6.PerformClick()
                    Assert.Empty(f.ListBox1.Items)
                    Assert.Empty(f.ListBox3.Items)
+                   ' With use box 47 off every number carries -100 in one factor: the scores turn large and negative.
+                   f.CheckBox47.Checked = False
+                   UI.Predict(f, 1, 5).Close()
+                   AssertCombinations(UI.Lines(f.ListBox1), 5)
                End Sub)
     End Sub
 
